@@ -152,7 +152,7 @@ Partial Public Class Player
         For i As Integer = 0 To SrcPluginInfMgr.Count - 1
             pluginInf = SrcPluginInfMgr.Item(i)
             If pluginInf.SchemeType = "DEVICE" And pluginInf.Resources = True Then
-                For j = 1 To pluginInf.Count - 1
+                For j = 0 To pluginInf.Count - 1
                     If pluginInf.MediaType = 1 Then
                         cboAudioSource.Items.Add(pluginInf.Item(j))
                     End If
@@ -317,7 +317,7 @@ Partial Public Class Player
                 Dim filenameXxtX As String
                 ' Only the bare name is written, so the .vip refers to its .wmv and .ppt as
                 ' files in the same folder; "C:\talks\intro" gives "intro".
-                idx = VIPfilenameBase.LastIndexOf("\")
+                idx = VIPfilenameBase.LastIndexOf(Path.DirectorySeparatorChar)
 
                 filenameXxtX = VIPfilenameBase
                 If idx > -1 Then

@@ -58,7 +58,7 @@ Partial Public Class Player
 
     End Sub
 
-    Private Sub Library_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Library_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
 
         ' The initial volume comes from View_VolumeBar, so the bar must hold its value before this
         ' runs.
@@ -101,7 +101,7 @@ Partial Public Class Player
     ''' Returns the player, label, timer and optional bar to their start state, and marks the stop
     ''' for ResumePlayer.
     ''' </summary>
-    Private Sub StopPlayer(ByVal player As AxWMPLib.AxWindowsMediaPlayer, ByVal timerLabel As Label, ByVal timer As Timer, ByVal playBar As HScrollBar)
+    Private Sub StopPlayer(ByVal player As AxWMPLib.AxWindowsMediaPlayer, ByVal timerLabel As Label, ByVal timer As Timer, Optional ByVal playBar As HScrollBar = Nothing)
         player.Ctlcontrols.stop()
         timerLabel.Text = "00:00"
         timer.Enabled = False
@@ -166,7 +166,7 @@ Partial Public Class Player
     '                                                       * START PLAYER EVENTS *
     '************************************************************************************************************************************
 
-    Private Sub DoTimerTick(ByVal player As AxWMPLib.AxWindowsMediaPlayer, ByVal withPreview As Boolean, ByVal timerLabel As Label, ByVal timer As Timer, ByVal playBar As HScrollBar)
+    Private Sub DoTimerTick(ByVal player As AxWMPLib.AxWindowsMediaPlayer, ByVal withPreview As Boolean, ByVal timerLabel As Label, ByVal timer As Timer, Optional ByVal playBar As HScrollBar = Nothing)
         ' All work sits in a Try with an empty Catch, so a missing deck, media or bad timestamp
         ' just skips that tick.
         Try

@@ -35,7 +35,7 @@ Partial Public Class Player
             ' keeps "C:\talks\", so the video and slide names on the first two lines are resolved
             ' relative to the folder of the .vip file.
             Dim fileNameWithPathOnly As String = OpenFile.FileName
-            Dim idx As Integer = fileNameWithPathOnly.LastIndexOf("\")
+            Dim idx As Integer = fileNameWithPathOnly.LastIndexOf(IO.Path.DirectorySeparatorChar)
             If idx > -1 Then
                 fileNameWithPathOnly = fileNameWithPathOnly.Substring(0, idx + 1)
             End If
@@ -646,7 +646,7 @@ Partial Public Class Player
     ''' m_seconds is reset, so elapsed time counts from the encoder start rather than from the
     ''' button press.
     ''' </summary>
-    Private Sub PreviewEncoder_OnStateChange(ByVal enumState As WMEncoderLib.WMENC_ENCODER_STATE)
+    Private Sub PreviewEncoder_OnStateChange(ByVal enumState As WMEncoderLib.WMENC_ENCODER_STATE) Handles Create_Preview_Encoder.OnStateChange
 
         If enumState = WMEncoderLib.WMENC_ENCODER_STATE.WMENC_ENCODER_STARTING Then
             Create_DurationTimer.Enabled = True

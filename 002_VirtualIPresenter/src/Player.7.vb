@@ -160,7 +160,7 @@ Partial Public Class Player
             ' Only the bare name is written, so the three files are found beside each other. For
             ' example, "C:\talks\demo" gives "demo", which produces the lines "demo.wmv" and
             ' "demo.ppt".
-            Dim idx As Integer = VIPfilenameBase.LastIndexOf("\")
+            Dim idx As Integer = VIPfilenameBase.LastIndexOf(Path.DirectorySeparatorChar)
             Dim name As String = VIPfilenameBase
             If idx > -1 Then
                 name = VIPfilenameBase.Substring(idx + 1)
@@ -284,7 +284,7 @@ Partial Public Class Player
     '******************************************************************************
     'Next Slide Button
     '******************************************************************************
-    Private Sub SlideShowEnd(ByVal Wn As Microsoft.Office.Interop.PowerPoint.Presentation)
+    Private Sub SlideShowEnd(ByVal Wn As Microsoft.Office.Interop.PowerPoint.Presentation) Handles oPPTApp.SlideShowEnd
         ' In full-screen mode the end of the PowerPoint show ends the recording. The flag is
         ' cleared before saving, so a repeated end event does not run StopAndSavePres a second
         ' time.
@@ -293,7 +293,7 @@ Partial Public Class Player
             StopAndSavePres()
         End If
     End Sub
-    Private Sub SlideShowNextSlideBuild(ByVal Wn As Microsoft.Office.Interop.PowerPoint.SlideShowWindow)
+    Private Sub SlideShowNextSlideBuild(ByVal Wn As Microsoft.Office.Interop.PowerPoint.SlideShowWindow) Handles oPPTApp.SlideShowNextBuild
         If isFullScreen Then
             ' A slide change within 2 seconds of the last recorded one is ignored. For example,
             ' with the last time at 40, a change at 41 gives 41 - 40 = 1 and is skipped, while 42
@@ -313,7 +313,7 @@ Partial Public Class Player
         End If
 
     End Sub
-    Private Sub SlideShowNextSlide(ByVal Wn As Microsoft.Office.Interop.PowerPoint.SlideShowWindow)
+    Private Sub SlideShowNextSlide(ByVal Wn As Microsoft.Office.Interop.PowerPoint.SlideShowWindow) Handles oPPTApp.SlideShowNextSlide
         If isFullScreen Then
             ' Unlike SlideShowNextSlideBuild, every slide change is recorded here, with no
             ' 2-second filter.

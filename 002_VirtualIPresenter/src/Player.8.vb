@@ -131,7 +131,7 @@ Partial Public Class Player
     ''' Only the stopped state is handled. The page is reset first, then the user chooses where to
     ''' keep the recording. If the dialog is cancelled, the temporary file is not copied or deleted.
     ''' </summary>
-    Private Sub Encoder_OnStateChange(ByVal enumState As WMEncoderLib.WMENC_ENCODER_STATE)
+    Private Sub Encoder_OnStateChange(ByVal enumState As WMEncoderLib.WMENC_ENCODER_STATE) Handles WMVEncoder.OnStateChange
         If enumState = WMEncoderLib.WMENC_ENCODER_STATE.WMENC_ENCODER_STOPPED Then
             initMobilePage()
 
@@ -188,7 +188,7 @@ Partial Public Class Player
             ' Names in the .vip are joined to the folder of the .vip, backslash included. For
             ' example, "C:\talks\a.vip" gives "C:\talks\", so a first line "a.wmv" becomes
             ' "C:\talks\a.wmv".
-            Dim lastIndexOfBackSlash As Integer = OpenFile.FileName.LastIndexOf("\")
+            Dim lastIndexOfBackSlash As Integer = OpenFile.FileName.LastIndexOf(Path.DirectorySeparatorChar)
             Dim directoryName As String = OpenFile.FileName
             If (lastIndexOfBackSlash > -1) Then directoryName = directoryName.Substring(0, lastIndexOfBackSlash + 1)
 
