@@ -41,12 +41,18 @@ Public Module Ui
                                                                  End Sub)
     End Sub
 
-    ''' <summary>Answers the next file dialog with the given path.</summary>
-    Public Sub AnswerFileDialog(ByVal dialog As FileDialog, ByVal path As String)
-        WhenShown(Function(f) f.GetType.Name = "FileDialogForm", Sub(f)
-                                                                      dialog.FileName = path
-                                                                      f.DialogResult = DialogResult.OK
-                                                                  End Sub)
+    ''' <summary>Answers the next file dialog by typing the path as its file name and clicking Open or Save.</summary>
+    Public Sub AnswerFileDialog(ByVal path As String)
+        WhenShown(Function(f) f.GetType.Name = "DialogForm", Sub(f)
+                                                                 Dim label As Control = f.Controls.OfType(Of Label)().First(Function(l) l.Text = "File name:")
+                                                                 f.Controls.OfType(Of ComboBox)().First(Function(c) c.Top = label.Top).Text = path
+                                                                 f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Open" Or b.Text = "Save").PerformClick()
+                                                             End Sub)
+    End Sub
+
+    ''' <summary>Cancels the next file dialog.</summary>
+    Public Sub CancelFileDialog()
+        WhenShown(Function(f) f.GetType.Name = "DialogForm", Sub(f) f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Cancel").PerformClick())
     End Sub
 
     ''' <summary>Shows a new Player, going on with the trial as the user does.</summary>
@@ -76,5 +82,35 @@ Public Module Ui
             Threading.Thread.Sleep(10)
         Loop While Now < until
     End Sub
+
+End Module
+
+Public Module Files
+
+    ''' <summary>Writes a deck with the given number of slides (OOXML zip content) and returns its path.</summary>
+    Public Function MakeDeck(ByVal path As String, ByVal slides As Integer) As String
+        Using zip As New Compression.ZipArchive(File.Create(path), Compression.ZipArchiveMode.Create)
+            For n As Integer = 1 To slides
+                Using w As New StreamWriter(zip.CreateEntry("ppt/slides/slide" & n & ".xml").Open())
+                    w.Write("<p:sld/>")
+                End Using
+            Next
+        End Using
+        Return path
+    End Function
+
+    ''' <summary>A new empty folder for one test's files.</summary>
+    Public Function NewFolder() As String
+        Dim dir As String = IO.Path.Combine(IO.Path.GetTempPath(), "vip-" & Guid.NewGuid.ToString("N"))
+        Directory.CreateDirectory(dir)
+        Return dir
+    End Function
+
+    ''' <summary>The ten-second test video, copied into the folder given.</summary>
+    Public Function CopyVideo(ByVal dir As String, ByVal name As String) As String
+        Dim path As String = IO.Path.Combine(dir, name)
+        File.Copy(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data", "talk.wmv"), path)
+        Return path
+    End Function
 
 End Module
