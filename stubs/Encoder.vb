@@ -42,9 +42,10 @@ Namespace WMEncoderLib
         Public Sub Reset()
         End Sub
 
+        ' An output file that can't be made fails the start before it is reported.
         Public Sub Start()
-            RaiseEvent OnStateChange(WMENC_ENCODER_STATE.WMENC_ENCODER_STARTING)
             System.IO.File.Create(File.LocalFileName).Close()
+            RaiseEvent OnStateChange(WMENC_ENCODER_STATE.WMENC_ENCODER_STARTING)
             started = Date.Now
             RaiseEvent OnStateChange(WMENC_ENCODER_STATE.WMENC_ENCODER_RUNNING)
         End Sub

@@ -9,14 +9,15 @@ Public Class StartTests
         Dim tabs As New List(Of String)
         WhenShown(Function(f) TypeOf f Is VirtualIPresenter.VIPTrial, Sub(f)
                                                                           trialText = f.Controls.Find("TrialDayLeft", True)(0).Text
+                                                                          ' The main window is looked for only once the trial dialog is answered.
+                                                                          WhenShown(Function(m) TypeOf m Is VirtualIPresenter.Player AndAlso Not f.Visible, Sub(m)
+                                                                                                                                          For Each page As TabPage In CType(m.Controls.Find("TabBar", True)(0), TabControl).TabPages
+                                                                                                                                              tabs.Add(page.Text)
+                                                                                                                                          Next
+                                                                                                                                          m.Close()
+                                                                                                                                      End Sub)
                                                                           CType(f.Controls.Find("ContinueButton", True)(0), Button).PerformClick()
                                                                       End Sub)
-        WhenShown(Function(f) TypeOf f Is VirtualIPresenter.Player, Sub(f)
-                                                                        For Each page As TabPage In CType(f.Controls.Find("TabBar", True)(0), TabControl).TabPages
-                                                                            tabs.Add(page.Text)
-                                                                        Next
-                                                                        f.Close()
-                                                                    End Sub)
         ' The program's own start: My.Application creates Player as its main form and runs it.
         Dim appType As Type = GetType(VirtualIPresenter.Player).Assembly.GetType("VirtualIPresenter.My.MyApplication")
         Dim app As Object = Activator.CreateInstance(appType, True)

@@ -137,21 +137,20 @@ Public Class EvalCriteriaHelp
                         Image.FromStream(curr.GetManifestResourceStream("VirtualIPresenter.b_star5.png"))}
 
         ' col1 is replaced by an image column at the same index so column 1 can hold the star
-        ' images. Its cells in rows 0 and 1 are then swapped for HMergedImageCell with LeftColumn
-        ' 0 and RightColumn 1, the same bounds as row 0 cell 0.
+        ' images. Its cells are HMergedImageCell; those in rows 0 and 1 get LeftColumn 0 and
+        ' RightColumn 1, the same bounds as row 0 cell 0.
         Eval_CriteriaDtl.Columns.Remove("col1")
         Dim newCol As New DataGridViewImageColumn
+        newCol.CellTemplate = New HMergedImageCell()
 
         Eval_CriteriaDtl.Columns.Insert(1, newCol) 'Insert an image column for the stars
 
-        Eval_CriteriaDtl.Rows(0).Cells(1) = New HMergedImageCell()
         Dim ImgCell As HMergedImageCell
         ImgCell = Eval_CriteriaDtl.Rows(0).Cells(1)
         ImgCell.Text = "Rating"
         ImgCell.LeftColumn = 0
         ImgCell.RightColumn = 1
 
-        Eval_CriteriaDtl.Rows(1).Cells(1) = New HMergedImageCell()
         Dim ImgCell1 As HMergedImageCell
         ImgCell1 = Eval_CriteriaDtl.Rows(1).Cells(1)
         ImgCell1.LeftColumn = 0

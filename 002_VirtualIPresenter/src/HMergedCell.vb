@@ -59,6 +59,7 @@ End Class
 
 ''' <summary>
 ''' The image column's member of a span: it shows its Text across the span rather than an image.
+''' A span of one column paints as a plain image cell.
 ''' </summary>
 Public Class HMergedImageCell
     Inherits DataGridViewImageCell
@@ -68,7 +69,11 @@ Public Class HMergedImageCell
     Public Text As String
 
     Protected Overrides Sub Paint(ByVal graphics As Graphics, ByVal clipBounds As Rectangle, ByVal cellBounds As Rectangle, ByVal rowIndex As Integer, ByVal cellState As DataGridViewElementStates, ByVal value As Object, ByVal formattedValue As Object, ByVal errorText As String, ByVal cellStyle As DataGridViewCellStyle, ByVal advancedBorderStyle As DataGridViewAdvancedBorderStyle, ByVal paintParts As DataGridViewPaintParts)
-        HMergedCell.PaintSpan(Me, graphics, cellBounds, cellStyle, LeftColumn, RightColumn)
+        If LeftColumn = RightColumn Then
+            MyBase.Paint(graphics, clipBounds, cellBounds, rowIndex, cellState, value, formattedValue, errorText, cellStyle, advancedBorderStyle, paintParts)
+        Else
+            HMergedCell.PaintSpan(Me, graphics, cellBounds, cellStyle, LeftColumn, RightColumn)
+        End If
     End Sub
 
 End Class

@@ -304,6 +304,7 @@ Partial Public Class Player
                 timerLabel.Text = "00:00"
                 timer.Enabled = False
                 If Not playBar Is Nothing Then playBar.Value = 0
+                st_ps = 0
                 oPPTPres.SlideShowWindow.View.First()
             End If
 

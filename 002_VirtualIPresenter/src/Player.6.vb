@@ -82,6 +82,7 @@ Partial Public Class Player
                             View_EvalGroup1.Visible = False
                             View_EvalGroup2.Visible = False
                             View_EvalGroup3.Visible = False
+                            View_EvalGroup4.Visible = False
                             View_EvalGroup0.Visible = True
 
                             View_EvalGroup0_Mark1.CurrentStarValue = 0
@@ -92,6 +93,7 @@ Partial Public Class Player
                             View_EvalGroup0.Visible = False
                             View_EvalGroup2.Visible = False
                             View_EvalGroup3.Visible = False
+                            View_EvalGroup4.Visible = False
                             View_EvalGroup1.Visible = True
 
                             View_EvalGroup1_Mark1.CurrentStarValue = 0
@@ -105,6 +107,7 @@ Partial Public Class Player
                             View_EvalGroup0.Visible = False
                             View_EvalGroup3.Visible = False
                             View_EvalGroup1.Visible = False
+                            View_EvalGroup4.Visible = False
                             View_EvalGroup2.Visible = True
 
                             View_EvalGroup2_Mark1.CurrentStarValue = 0
@@ -121,6 +124,7 @@ Partial Public Class Player
                             View_EvalGroup0.Visible = False
                             View_EvalGroup2.Visible = False
                             View_EvalGroup1.Visible = False
+                            View_EvalGroup4.Visible = False
                             View_EvalGroup3.Visible = True
 
                             View_EvalGroup3_Mark1.CurrentStarValue = 0
