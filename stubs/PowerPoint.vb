@@ -170,6 +170,8 @@ Namespace Microsoft.Office.Interop.PowerPoint
             End Get
             Set(ByVal value As Single)
                 Form.Width = CInt(value)
+                ' Not held inside the program's window (no SetParent here): kept at the screen's top right, off its menu.
+                Form.Left = Screen.PrimaryScreen.Bounds.Right - Form.Width
             End Set
         End Property
     End Class

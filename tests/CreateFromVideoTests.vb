@@ -22,10 +22,6 @@ Public Class CreateFromVideoTests
         Next
     End Sub
 
-    Private Sub Click(ByVal p As Player, ByVal button As String)
-        CType(Member(p, button), Button).PerformClick()
-    End Sub
-
     <Fact>
     Public Sub TimesDeckAgainstVideoAndSavesThePackage()
         Dim dir As String = NewFolder()

@@ -21,10 +21,6 @@ Public Class CreateTests
         Next
     End Sub
 
-    Private Sub Click(ByVal p As Player, ByVal button As String)
-        CType(Member(p, button), Button).PerformClick()
-    End Sub
-
     Private Function Enabled(ByVal p As Player, ByVal control As String) As Boolean
         Return CType(Member(p, control), Control).Enabled
     End Function

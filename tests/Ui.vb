@@ -70,6 +70,11 @@ Public Module Ui
         Return target.GetType.GetProperty(name, flags).GetValue(target, Nothing)
     End Function
 
+    ''' <summary>Clicks the form's button of that name.</summary>
+    Public Sub Click(ByVal form As Form, ByVal button As String)
+        CType(Member(form, button), Button).PerformClick()
+    End Sub
+
     Public Function CallPrivate(ByVal target As Object, ByVal name As String, ByVal ParamArray args() As Object) As Object
         Return target.GetType.GetMethod(name, BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public).Invoke(target, args)
     End Function
