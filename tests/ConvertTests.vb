@@ -9,7 +9,7 @@ Public Class ConvertTests
     <Fact>
     Public Sub RecordsPreviewAreaWhileViPPlaysAndSavesRecording()
         Dim dir As String = MakeViP()
-        Dim p As Player = OpenConvertTab()
+        Dim p As Player = OpenPlayer("ViP_Convert")
         Try
             Dim tmp As String = Member(p, "recFiledir") & Member(p, "tmpRecFile")
             ' The window moved as a user may, so that the box's top and bottom margins are odd.
@@ -50,14 +50,14 @@ Public Class ConvertTests
     <Fact>
     Public Sub StereoMixIsChosenElseTheFirstDevice()
         Dim devices() As String = CaptureStandIn.CaptureDevices.AudioDevices
-        Dim p As Player = OpenConvertTab()
+        Dim p As Player = OpenPlayer("ViP_Convert")
         Try
             Dim combo As ComboBox = Member(p, "AudioDeviceCombo")
             Assert.Equal("Stereo Mix (Stand-in Audio)", combo.SelectedItem)
 
             devices(1) = "Line In (Stand-in Audio)"
             CType(Member(p, "TabBar"), TabControl).SelectedIndex = 0
-            CType(Member(p, "TabBar"), TabControl).SelectedTab = Member(p, "ViP_Convert")
+            SelectTab(p, "ViP_Convert")
             Assert.Equal("Microphone (Stand-in Audio)", combo.SelectedItem)
         Finally
             devices(1) = "Stereo Mix (Stand-in Audio)"
@@ -69,7 +69,7 @@ Public Class ConvertTests
     <Fact>
     Public Sub CancelledSaveKeepsNothingAndStopRestoresPage()
         Dim dir As String = MakeViP()
-        Dim p As Player = OpenConvertTab()
+        Dim p As Player = OpenPlayer("ViP_Convert")
         Try
             Open(p, Path.Combine(dir, "talk.vip"))
             CancelFileDialog()
@@ -91,12 +91,6 @@ Public Class ConvertTests
         End Try
     End Sub
 
-    ''' <summary>A Player past the trial, on the Convert VIP tab as the user picks it.</summary>
-    Private Function OpenConvertTab() As Player
-        Dim p As Player = OpenPlayer()
-        CType(Member(p, "TabBar"), TabControl).SelectedTab = Member(p, "ViP_Convert")
-        Return p
-    End Function
 
     ''' <summary>Open VIP File..., answered with the .vip given.</summary>
     Private Sub Open(ByVal p As Player, ByVal vip As String)

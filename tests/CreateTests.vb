@@ -7,7 +7,7 @@ Public Class CreateTests
     Private Function PreviewWithDeck(ByVal p As Player, ByVal dir As String, ByVal slides As Integer) As Player
         ' Every capture device is listed (else the tab would stop on its "no device" warning).
         Assert.Equal(3, CType(Member(p, "cboAudioSource"), ComboBox).Items.Count + CType(Member(p, "cboVideoSource"), ComboBox).Items.Count)
-        CType(Member(p, "TabBar"), TabControl).SelectedTab = Member(p, "CreateVIP")
+        SelectTab(p, "CreateVIP")
         Click(p, "Create_PreviewVidBtn")
         AnswerFileDialog(MakeDeck(Path.Combine(dir, "deck.pptx"), slides))
         Click(p, "Create_OpenPPTBtn")

@@ -21,13 +21,6 @@ Public Class ManageEvaluationsTests
         Return evl
     End Function
 
-    ''' <summary>Shows a Player on the Manage Evaluations tab.</summary>
-    Private Shared Function OpenTab() As Player
-        Dim p As Player = OpenPlayer()
-        CType(Member(p, "TabBar"), TabControl).SelectedTab = CType(Member(p, "ViewEval"), TabPage)
-        Return p
-    End Function
-
     ''' <summary>Answers the file dialog of the tab's button with the path and clicks the button.</summary>
     Private Shared Sub ClickWithFile(ByVal p As Player, ByVal button As String, ByVal path As String)
         AnswerFileDialog(path)
@@ -49,7 +42,7 @@ Public Class ManageEvaluationsTests
 
     <Fact>
     Public Sub OpenShowsGroupsRecordsAndSummaries()
-        Dim p As Player = OpenTab()
+        Dim p As Player = OpenPlayer("ViewEval")
         Try
             ClickWithFile(p, "ViewEval_OpenBtn", WriteEvl(Talks))
 
@@ -76,7 +69,7 @@ Public Class ManageEvaluationsTests
     Public Sub AppendJoinsALoadedHeaderAndAddsANewOne()
         Dim more As String = WriteEvl({Talks(0), "3/4/2024 08:00 AM;Dee;Intro;T-01;2;so so;3;ok",
                                        " Group 2;Technical Content;Presentation Clarity;Misc. Marks", "3/5/2024 08:00 AM;Eve;Outro;T-03;4;a;4;b;5;c", "end"})
-        Dim p As Player = OpenTab()
+        Dim p As Player = OpenPlayer("ViewEval")
         Try
             ClickWithFile(p, "ViewEval_OpenBtn", WriteEvl(Talks))
             ClickWithFile(p, "ViewEval_AppendBtn", more)
@@ -95,7 +88,7 @@ Public Class ManageEvaluationsTests
     <Fact>
     Public Sub SaveKeepsEditsOfEveryGroupAndOpenReadsThemBack()
         Dim saved As String = Path.Combine(NewFolder(), "saved.evl")
-        Dim p As Player = OpenTab()
+        Dim p As Player = OpenPlayer("ViewEval")
         Try
             ClickWithFile(p, "ViewEval_OpenBtn", WriteEvl(Talks))
             Dim grid As DataGridView = Member(p, "ViewEval_EvalView")
@@ -120,7 +113,7 @@ Public Class ManageEvaluationsTests
     <Fact>
     Public Sub ExportWritesTheShownGroupAsCsv()
         Dim csv As String = Path.Combine(NewFolder(), "talks.csv")
-        Dim p As Player = OpenTab()
+        Dim p As Player = OpenPlayer("ViewEval")
         Try
             ClickWithFile(p, "ViewEval_OpenBtn", WriteEvl({Talks(0), "3/1/2024 10:00 AM;Ann;Intro, part 1;T-01;3;clear, short;4;ok", "end"}))
             ClickWithFile(p, "ViewEval_ExportBtn", csv)
@@ -136,7 +129,7 @@ Public Class ManageEvaluationsTests
     Public Sub MarkThatIsNotAWholeNumberStopsSummarySaveAndExport()
         Dim dir As String = NewFolder()
         Dim texts As New List(Of String)
-        Dim p As Player = OpenTab()
+        Dim p As Player = OpenPlayer("ViewEval")
         Try
             ' Evaluator already chosen, so opening builds the summary once (one warning).
             CType(Member(p, "ViewEval_EvaluatorRB"), RadioButton).PerformClick()
@@ -159,7 +152,7 @@ Public Class ManageEvaluationsTests
     <Fact>
     Public Sub MarksOutsideZeroToFiveAreClamped()
         Dim saved As String = Path.Combine(NewFolder(), "saved.evl")
-        Dim p As Player = OpenTab()
+        Dim p As Player = OpenPlayer("ViewEval")
         Try
             ClickWithFile(p, "ViewEval_OpenBtn", WriteEvl({Talks(0), "3/1/2024 10:00 AM;Ann;Intro;T-01;7;clear;-2;ok", "end"}))
             Assert.Equal("1 5 5 5 0 0 0 0 0", Summary(p)("Ann"))

@@ -14,13 +14,6 @@ Public Class SetEvaluationTests
         Return vip
     End Function
 
-    ''' <summary>Shows a Player on the Set Evaluation tab.</summary>
-    Private Shared Function OpenTab() As Player
-        Dim p As Player = OpenPlayer()
-        CType(Member(p, "TabBar"), TabControl).SelectedTab = CType(Member(p, "CreateEval"), TabPage)
-        Return p
-    End Function
-
     ''' <summary>Clicks Done and returns the message box text it shows.</summary>
     Private Shared Function ClickDone(ByVal p As Player) As String
         Dim texts As New List(Of String)
@@ -32,7 +25,7 @@ Public Class SetEvaluationTests
     <Fact>
     Public Sub DoneRewritesTheChosenVip()
         Dim vip As String = WriteVip("EvalGroup=Group 3")
-        Dim p As Player = OpenTab()
+        Dim p As Player = OpenPlayer("CreateEval")
         Try
             AnswerFileDialog(vip)
             CType(Member(p, "Eval_SelectVIPBtn"), Button).PerformClick()
@@ -56,7 +49,7 @@ Public Class SetEvaluationTests
     <Fact>
     Public Sub DoneAddsAMissingGroupLineWithGroup4AspectsAndReplacesSaveTo()
         Dim vip As String = WriteVip("SaveTo=Web")
-        Dim p As Player = OpenTab()
+        Dim p As Player = OpenPlayer("CreateEval")
         Try
             CType(Member(p, "EvalVipDirTB"), TextBox).Text = vip
             CType(Member(p, "EvalGroup4RB"), RadioButton).PerformClick()
@@ -73,7 +66,7 @@ Public Class SetEvaluationTests
 
     <Fact>
     Public Sub Group4WithoutAspectsOrWithADuplicateWarnsAndGivesPlainGroup4()
-        Dim p As Player = OpenTab()
+        Dim p As Player = OpenPlayer("CreateEval")
         Try
             CType(Member(p, "EvalGroup4RB"), RadioButton).PerformClick()
             Dim texts As New List(Of String)
@@ -94,7 +87,7 @@ Public Class SetEvaluationTests
     <Fact>
     Public Sub DoneWithoutAFileOrWithAVanishedFileWarns()
         Dim vip As String = WriteVip("EvalGroup=Group 3")
-        Dim p As Player = OpenTab()
+        Dim p As Player = OpenPlayer("CreateEval")
         Try
             Assert.Equal("Please select a VIP file first.", ClickDone(p))
 
@@ -110,7 +103,7 @@ Public Class SetEvaluationTests
 
     <Fact>
     Public Sub TypingInAnAspectComboCompletesTheAspect()
-        Dim p As Player = OpenTab()
+        Dim p As Player = OpenPlayer("CreateEval")
         Try
             Dim combo As ComboBox = Member(p, "CreateEval_TypeX_Combo3")
             combo.Focus()

@@ -55,13 +55,19 @@ Public Module Ui
         WhenShown(Function(f) f.GetType.Name = "DialogForm", Sub(f) f.Controls.OfType(Of Button)().First(Function(b) b.Text = "Cancel").PerformClick())
     End Sub
 
-    ''' <summary>Shows a new Player, going on with the trial as the user does.</summary>
-    Public Function OpenPlayer() As Player
+    ''' <summary>Shows a new Player, going on with the trial as the user does, on the tab page named if one is.</summary>
+    Public Function OpenPlayer(Optional ByVal tab As String = Nothing) As Player
         ClickWhenShown(Of VIPTrial)("ContinueButton")
         Dim p As New Player
         p.Show()
+        If tab IsNot Nothing Then SelectTab(p, tab)
         Return p
     End Function
+
+    ''' <summary>Picks the tab page of that name, as the user does.</summary>
+    Public Sub SelectTab(ByVal p As Player, ByVal tab As String)
+        CType(Member(p, "TabBar"), TabControl).SelectedTab = CType(Member(p, tab), TabPage)
+    End Sub
 
     Public Function Member(ByVal target As Object, ByVal name As String) As Object
         Dim flags As BindingFlags = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
