@@ -1,8 +1,9 @@
 ' Stand-in for the automation objects of the PowerPoint host program (Microsoft.Office.Interop.PowerPoint and the
 ' Microsoft.Office.Core parts the program names). PowerPoint can't be had here and is not rebuilt: it renders nothing.
 ' A presentation reads its slide count from the deck itself (OOXML zip content, whatever its extension); its slide
-' show is a plain window of its own that shows the deck's file name and "Slide N of M", and a click on it moves the
-' show on. The Application raises SlideShowNextSlide at each slide change and SlideShowEnd when a show ends.
+' show is a plain window that shows the deck's file name and "Slide N of M", and a click on it moves the show on.
+' Its X window carries PowerPoint's show window class, "screenClass", so the program finds it and moves it into its
+' box. The Application raises SlideShowNextSlide at each slide change and SlideShowEnd when a show ends.
 Imports System.IO
 Imports System.IO.Compression
 Imports System.Runtime.InteropServices
@@ -170,8 +171,6 @@ Namespace Microsoft.Office.Interop.PowerPoint
             End Get
             Set(ByVal value As Single)
                 Form.Width = CInt(value)
-                ' Not held inside the program's window (no SetParent here): kept at the screen's top right, off its menu.
-                Form.Left = Screen.PrimaryScreen.Bounds.Right - Form.Width
             End Set
         End Property
     End Class
@@ -226,6 +225,24 @@ Namespace Microsoft.Office.Interop.PowerPoint
             AddHandler FormClosed, Sub() wn.Pres.EndShow()
             ShowPosition()
         End Sub
+
+        ' Mono sets no WM_CLASS; the class is set on the X window (the form's Handle) once it exists.
+        Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            Dim hint As New XClassHint With {.Name = "screenClass", .ClassName = "screenClass"}
+            Dim display As IntPtr = XOpenDisplay(IntPtr.Zero)
+            XSetClassHint(display, Handle, hint)
+            XCloseDisplay(display)
+        End Sub
+
+        Private Structure XClassHint
+            <MarshalAs(UnmanagedType.LPStr)> Public Name As String
+            <MarshalAs(UnmanagedType.LPStr)> Public ClassName As String
+        End Structure
+
+        Private Declare Function XOpenDisplay Lib "libX11" (ByVal name As IntPtr) As IntPtr
+        Private Declare Function XSetClassHint Lib "libX11" (ByVal display As IntPtr, ByVal window As IntPtr, ByRef hint As XClassHint) As Integer
+        Private Declare Function XCloseDisplay Lib "libX11" (ByVal display As IntPtr) As Integer
 
         Protected Overrides ReadOnly Property ShowWithoutActivation As Boolean
             Get

@@ -24,6 +24,13 @@ Public Class ViewTests
         Return CType(Member(p, "oPPTPres"), Presentation).SlideShowWindow.View.CurrentShowPosition
     End Function
 
+    ' A window's screen position, read by the program's own GetWindowRect.
+    Private Shared Function TopLeft(ByVal handle As IntPtr) As Drawing.Point
+        Dim args() As Object = {handle, New Player.RECT}
+        GetType(Player).GetMethod("GetWindowRect", BindingFlags.Static Or BindingFlags.NonPublic).Invoke(Nothing, args)
+        Return New Drawing.Point(CType(args(1), Player.RECT).Left, CType(args(1), Player.RECT).Top)
+    End Function
+
     ' The duration timer's tick and the play bar's scroll, raised on the controls themselves.
     Private Shared Sub Tick(ByVal p As Player)
         CallPrivate(Member(p, "View_DurationTimer"), "OnTick", EventArgs.Empty)
@@ -48,6 +55,9 @@ Public Class ViewTests
             Assert.Equal(Path.Combine(dir, "talk.wmv"), player.URL)
             Assert.Equal(WMPLib.WMPPlayState.wmppsPlaying, player.playState)
             Assert.Equal(1, Slide(p))
+            ' The show is moved into its box, at the box's top left.
+            Dim show As Form = Windows.Forms.Application.OpenForms.Cast(Of Form).Single(Function(f) f.GetType.Name = "ShowForm")
+            Assert.Equal(TopLeft(CType(Member(p, "View_PPTBox"), Control).Handle), TopLeft(show.Handle))
 
             ' Played in real time, the timer moves the deck at 00:01.
             Pump(1600)
