@@ -17,7 +17,6 @@ Namespace WMPLib
         Public Property volume As Integer = 50
         Public Property mute As Boolean
         Public Property enableErrorDialogs As Boolean
-        Public Property PlayAgain As Boolean
     End Class
 
     Public Class PlayerMedia

@@ -91,6 +91,25 @@ Public Class ConvertTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub FailingStartReturnsThePageWithItsDevicePickers()
+        Dim dir As String = MakeViP()
+        Dim p As Player = OpenPlayer("ViP_Convert")
+        Try
+            ' The recording's temporary file would go into a folder that does not exist.
+            GetType(Player).GetField("recFiledir", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).SetValue(p, Path.Combine(dir, "missing") & "\")
+            Open(p, Path.Combine(dir, "talk.vip"))
+
+            Assert.True(CType(Member(p, "AudioDeviceCombo"), ComboBox).Enabled)
+            Assert.True(CType(Member(p, "UserInputPinCombo"), ComboBox).Enabled)
+            Assert.True(CType(Member(p, "Mobil_OpenVIPPresBtn"), Button).Enabled)
+            Assert.False(CType(Member(p, "Mobil_StopBtn"), Button).Enabled)
+            Assert.False(CBool(Member(p, "disableTabSelection")))
+        Finally
+            p.Close()
+            p.Dispose()
+        End Try
+    End Sub
 
     ''' <summary>Open VIP File..., answered with the .vip given.</summary>
     Private Sub Open(ByVal p As Player, ByVal vip As String)

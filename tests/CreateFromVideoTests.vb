@@ -42,11 +42,12 @@ Public Class CreateFromVideoTests
         AnswerFileDialog(Path.Combine(dir, "mytalk"))
         Click(p, "CreateFromVideo_StopRecBtn")
 
-        Assert.Equal(New String() {"mytalk.wmv", "mytalk.ppt", "00:05", "00:12", "stop", "My talk", "T-1", "EvalGroup=Group 3"},
+        Assert.Equal(New String() {"mytalk.wmv", "mytalk.pptx", "00:05", "00:12", "stop", "My talk", "T-1", "EvalGroup=Group 3"},
                      File.ReadAllLines(Path.Combine(dir, "mytalk.vip")))
-        Assert.Equal(File.ReadAllBytes(Path.Combine(dir, "deck.pptx")), File.ReadAllBytes(Path.Combine(dir, "mytalk.ppt")))
+        Assert.Equal(File.ReadAllBytes(Path.Combine(dir, "deck.pptx")), File.ReadAllBytes(Path.Combine(dir, "mytalk.pptx")))
         Assert.Equal(videoBytes, File.ReadAllBytes(Path.Combine(dir, "mytalk.wmv")))
-        Assert.False(File.Exists(Path.Combine(dir, "talk.wmv")))
+        ' The user's own video is kept.
+        Assert.Equal(videoBytes, File.ReadAllBytes(Path.Combine(dir, "talk.wmv")))
         ' The page is reset and tabs can be changed again.
         Assert.Equal("00:00", CType(Member(p, "CreateFromVideo_TimeLabel"), Label).Text)
         Assert.Equal("", CType(Member(p, "CreateFromVideo_TitleBox"), TextBox).Text)
@@ -62,6 +63,7 @@ Public Class CreateFromVideoTests
     Public Sub NextSlidePastTheLastSlideClosesTheDeckAndUntitledIsSavedAsNoTitle()
         Dim dir As String = NewFolder()
         Dim p As Player = StartSession(dir, 2)
+        Dim videoBytes() As Byte = File.ReadAllBytes(Path.Combine(dir, "talk.wmv"))
         Dim app As Microsoft.Office.Interop.PowerPoint.Application = Member(p, "oPPTApp")
         For Each second As Integer In New Integer() {3, 3}
             Ticks(p, second)
@@ -72,11 +74,13 @@ Public Class CreateFromVideoTests
         Click(p, "CreateFromVideo_NextSlideBtn")
         Assert.False(CType(Member(p, "CreateFromVideo_NextSlideBtn"), Button).Enabled)
         Assert.Empty(app.Presentations)
-        AnswerFileDialog(Path.Combine(dir, "untitled.vip"))
+        ' Saved under the video's own name, the video stays as it is.
+        AnswerFileDialog(Path.Combine(dir, "talk.vip"))
         Click(p, "CreateFromVideo_StopRecBtn")
 
-        Assert.Equal(New String() {"untitled.wmv", "untitled.ppt", "00:03", "00:06", "stop", "No title", "", "EvalGroup=Group 3"},
-                     File.ReadAllLines(Path.Combine(dir, "untitled.vip")))
+        Assert.Equal(New String() {"talk.wmv", "talk.pptx", "00:03", "00:06", "stop", "No title", "", "EvalGroup=Group 3"},
+                     File.ReadAllLines(Path.Combine(dir, "talk.vip")))
+        Assert.Equal(videoBytes, File.ReadAllBytes(Path.Combine(dir, "talk.wmv")))
         p.Close()
         p.Dispose()
     End Sub

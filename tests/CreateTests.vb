@@ -60,9 +60,9 @@ Public Class CreateTests
         Click(p, "Create_StopSavePresBtn")
         WaitForReset(p)
 
-        Assert.Equal(New String() {"live.wmv", "live.ppt", "00:05", "00:11", "stop", "Live talk", "L-1", "EvalGroup=Group 3"},
+        Assert.Equal(New String() {"live.wmv", "live.pptx", "00:05", "00:11", "stop", "Live talk", "L-1", "EvalGroup=Group 3"},
                      File.ReadAllLines(Path.Combine(dir, "live.vip")))
-        Assert.Equal(File.ReadAllBytes(Path.Combine(dir, "deck.pptx")), File.ReadAllBytes(Path.Combine(dir, "live.ppt")))
+        Assert.Equal(File.ReadAllBytes(Path.Combine(dir, "deck.pptx")), File.ReadAllBytes(Path.Combine(dir, "live.pptx")))
         Dim note As String = File.ReadAllText(Path.Combine(dir, "live.wmv"))
         Assert.Contains("Profile: Windows Media Video 8 for Local Area Network (384 Kbps)", note)
         Assert.Contains("Video input: Device://Stand-in Video Capture", note)
@@ -98,9 +98,9 @@ Public Class CreateTests
         Next
         WaitForReset(p)
 
-        Assert.Equal(New String() {"full.wmv", "full.ppt", "00:05", "00:09", "00:12", "stop", "No title", "", "EvalGroup=Group 3"},
+        Assert.Equal(New String() {"full.wmv", "full.pptx", "00:05", "00:09", "00:12", "stop", "No title", "", "EvalGroup=Group 3"},
                      File.ReadAllLines(Path.Combine(dir, "full.vip")))
-        Assert.Equal(File.ReadAllBytes(Path.Combine(dir, "deck.pptx")), File.ReadAllBytes(Path.Combine(dir, "full.ppt")))
+        Assert.Equal(File.ReadAllBytes(Path.Combine(dir, "deck.pptx")), File.ReadAllBytes(Path.Combine(dir, "full.pptx")))
         Assert.Contains("Profile: Windows Media Video 8 for Dial-up Modems (56 Kbps)", File.ReadAllText(Path.Combine(dir, "full.wmv")))
         Assert.False(File.Exists(TempRecording(p)))
         p.Close()
@@ -145,6 +145,25 @@ Public Class CreateTests
         Assert.True(Enabled(p, "cboAudioSource") And Enabled(p, "Create_PreviewVidBtn"))
         Assert.False(Enabled(p, "Create_RecordBtn") Or Enabled(p, "Create_NextSlideBtn") Or Enabled(p, "Create_StopPreviewVidBtn"))
         Assert.False(CType(Member(p, "Create_DurationTimer"), Timer).Enabled)
+        Assert.False(CBool(Member(p, "disableTabSelection")))
+        p.Close()
+        p.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub FailingSaveShowsTheErrorAndReturnsToThePickers()
+        Dim dir As String = NewFolder()
+        Dim p As Player = PreviewWithDeck(OpenPlayer(), dir, 2)
+        Dim messages As New List(Of String)
+        AnswerFileDialog(Path.Combine(dir, "lost"))
+        Click(p, "Create_RecordBtn")
+        ' The deck is gone by the time the recording is saved, so its copy fails.
+        File.Delete(Path.Combine(dir, "deck.pptx"))
+        CloseMessageBox(messages)
+        Click(p, "Create_StopSavePresBtn")
+
+        Assert.Equal(New String() {"An error occurred during the recording. Please try again!"}, messages)
+        Assert.True(Enabled(p, "cboAudioSource") And Enabled(p, "Create_PreviewVidBtn"))
         Assert.False(CBool(Member(p, "disableTabSelection")))
         p.Close()
         p.Dispose()

@@ -67,7 +67,8 @@ Public Class ManageEvaluationsTests
 
     <Fact>
     Public Sub AppendJoinsALoadedHeaderAndAddsANewOne()
-        Dim more As String = WriteEvl({Talks(0), "3/4/2024 08:00 AM;Dee;Intro;T-01;2;so so;3;ok",
+        ' A blank first line is passed over.
+        Dim more As String = WriteEvl({"", Talks(0), "3/4/2024 08:00 AM;Dee;Intro;T-01;2;so so;3;ok",
                                        " Group 2;Technical Content;Presentation Clarity;Misc. Marks", "3/5/2024 08:00 AM;Eve;Outro;T-03;4;a;4;b;5;c", "end"})
         Dim p As Player = OpenPlayer("ViewEval")
         Try
@@ -80,6 +81,20 @@ Public Class ManageEvaluationsTests
             Assert.Equal("Technical Content;Presentation Clarity;Misc. Marks", combo.Items(2))
             combo.SelectedIndex = 2
             Assert.Equal({"3/5/2024 08:00 AM;Eve;Outro;T-03;4;a;4;b;5;c"}, Records(p))
+        Finally
+            p.Close() : p.Dispose()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub HeadingWithoutRecordsKeepsTheNextGroupsRecordsApart()
+        Dim p As Player = OpenPlayer("ViewEval")
+        Try
+            ClickWithFile(p, "ViewEval_OpenBtn", WriteEvl(Talks.Take(4).Concat({" Group 2;Technical Content;Presentation Clarity;Misc. Marks"}).Concat(Talks.Skip(4)).ToArray))
+
+            Assert.Equal(Talks.Skip(1).Take(3).ToArray, Records(p))
+            CType(Member(p, "ViewEval_SelectTypesCombo"), ComboBox).SelectedIndex = 2
+            Assert.Equal({"3/3/2024 11:00 AM;Cy;Intro;T-01;4;good"}, Records(p))
         Finally
             p.Close() : p.Dispose()
         End Try

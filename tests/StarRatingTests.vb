@@ -26,6 +26,14 @@ Public Class StarRatingTests
         raise(3, "OnMouseLeave")
         Assert.Equal(0, control.CurrentStarValue)
         Assert.Equal(0, lit())
+
+        ' A value above the star count lights every star, also after fewer stars are set.
+        control.CurrentStarValue = 5
+        control.StarCount = 3
+        stars = control.Controls.Cast(Of Star)().ToArray
+        Assert.Equal(3, lit())
+        control.CurrentStarValue = 4
+        Assert.Equal(3, lit())
         control.Dispose()
     End Sub
 

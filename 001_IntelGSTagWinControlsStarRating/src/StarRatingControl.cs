@@ -143,7 +143,9 @@ namespace Intel.GSTag.WinControls.StarRating {
 		private void AddTheStars() {
 			Star star = null;
 
-			// Remove any stars that were previously created.
+			// Remove and dispose any stars that were previously created.
+			for (int i = this.Controls.Count - 1; i >= 0; --i)
+				this.Controls[i].Dispose();
 			this.Controls.Clear();
 
 			for (int i = 0; i < _starCount; ++i) {
@@ -207,11 +209,12 @@ namespace Intel.GSTag.WinControls.StarRating {
 			// InvalidCastException.
 			foreach (Star star in this.Controls) {
 				// All lit stars use the image for the chosen value; with value 3, stars 1 to 3
-				// show _onImages[2] and the rest show the off image. With 0, every star is off.
+				// show _onImages[2] and the rest show the off image. With 0, every star is off. A
+				// value above StarCount lights every star with the last image.
 				if (star.StarNumber > starNumber)
 					star.StarOff(_offImage);
 				else
-					star.StarOn(_onImages[starNumber - 1]);
+					star.StarOn(_onImages[Math.Min(starNumber, _onImages.Length) - 1]);
 			}
 		}
 		

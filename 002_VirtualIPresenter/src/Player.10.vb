@@ -248,7 +248,7 @@ Partial Public Class Player
     ''' Advances the slide show and records the elapsed second for that change. If the show is
     ''' already past the last slide, the deck is closed and the button disabled instead.
     ''' Example: a click at 42 s with b = 1 stores time_vip_arr(1) = 42 and makes b 2. Any
-    ''' exception is discarded; if it is thrown before the increment, b stays the same.
+    ''' exception is shown; if it is thrown before the increment, b stays the same.
     ''' </summary>
     Private Sub CreateFromVideo_NextSlideBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CreateFromVideo_NextSlideBtn.Click
         Try
@@ -267,7 +267,7 @@ Partial Public Class Player
             End If
             b = b + 1
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, APP_NAME)
         End Try
 
     End Sub
@@ -302,9 +302,9 @@ Partial Public Class Player
 
             VIPfilenameBase = SaveFileDialog1.FileName
 
-            ' Cuts the last four characters, e.g. "C:\talks\intro.vip" becomes
+            ' Cuts the ".vip" ending, e.g. "C:\talks\intro.vip" becomes
             ' "C:\talks\intro".
-            If VIPfilenameBase.ToLower().Contains(".vip") Then
+            If VIPfilenameBase.ToLower().EndsWith(".vip") Then
                 VIPfilenameBase = VIPfilenameBase.Substring(0, VIPfilenameBase.Length - 4)
             End If
 
@@ -327,14 +327,15 @@ Partial Public Class Player
                 ' Layout: video name, deck name, one mm:ss line per slide change, "stop",
                 ' title, ID, then a group line.
                 f2.WriteLine(filenameXxtX & ".wmv")
-                f2.WriteLine(filenameXxtX & ".ppt")
+                f2.WriteLine(filenameXxtX & Path.GetExtension(opptfile2))
 
                 ' With b = 3, slots 1 and 2 are written; with no advances (b = 1) no time
                 ' lines appear.
                 For ik = 1 To b - 1
                     outm2 = time_vip_arr(ik)
-                    ' Seconds become a minutes:seconds string, e.g. 75 gives "01:15".
-                    f2.WriteLine(Date.MinValue.AddSeconds(outm2).ToString("mm:ss"))
+                    ' Seconds become a minutes:seconds string, e.g. 75 gives "01:15" and 3675
+                    ' gives "61:15".
+                    f2.WriteLine((outm2 \ 60).ToString("00") & ":" & (outm2 Mod 60).ToString("00"))
                 Next
 
                 f2.WriteLine("stop")
@@ -347,24 +348,16 @@ Partial Public Class Player
 
                 f2.Close()
 
-                ' CopyFile without overwrite throws if the target exists, so any old copy is
-                ' deleted first.
-                If My.Computer.FileSystem.FileExists(VIPfilenameBase & ".ppt") Then
-                    My.Computer.FileSystem.DeleteFile(VIPfilenameBase & ".ppt")
+                ' The user's own deck and video are copied over any old copy and kept; the deck
+                ' keeps its extension, .ppt or .pptx. Saved under its own name, a file is already
+                ' in place.
+                If String.Compare(Path.GetFullPath(opptfile2), Path.GetFullPath(VIPfilenameBase & Path.GetExtension(opptfile2)), True) <> 0 Then
+                    My.Computer.FileSystem.CopyFile(opptfile2, VIPfilenameBase & Path.GetExtension(opptfile2), True)
                 End If
 
-                ' The copy is always named with .ppt, whatever the source extension was.
-                My.Computer.FileSystem.CopyFile(opptfile2, VIPfilenameBase & ".ppt")
-
-                'Copy temp file WMV to WMV file name
-                If My.Computer.FileSystem.FileExists(VIPfilenameBase & ".wmv") Then
-                    My.Computer.FileSystem.DeleteFile(VIPfilenameBase & ".wmv")
+                If String.Compare(Path.GetFullPath(originalWmv), Path.GetFullPath(VIPfilenameBase & ".wmv"), True) <> 0 Then
+                    My.Computer.FileSystem.CopyFile(originalWmv, VIPfilenameBase & ".wmv", True)
                 End If
-
-                ' Copy then delete acts as a move, so the source video no longer exists at its
-                ' old path afterwards.
-                My.Computer.FileSystem.CopyFile(originalWmv, VIPfilenameBase & ".wmv")
-                My.Computer.FileSystem.DeleteFile(originalWmv)
             Catch ex As Exception
                 MsgBox("An error occurred during the recording. Please try again!", MsgBoxStyle.Critical, APP_NAME)
             End Try

@@ -71,7 +71,7 @@ Partial Public Class Player
         View_AxWindowsMediaPlayer.settings.enableErrorDialogs = False
         ' disable the context menu
         View_AxWindowsMediaPlayer.enableContextMenu = False
-        View_AxWindowsMediaPlayer.settings.PlayAgain = False
+        PlayAgain = False
 
     End Sub
 

@@ -413,9 +413,8 @@ Partial Public Class Player
         Dim curRecComment4 As String = ""
         Dim curRecEvalGroup As String = ""
         Dim i As Integer
-        ' Holds the rewritten lines at indices 0 to 1000, so the existing file plus the inserted
-        ' record must fit in 1001 lines.
-        Dim temparray(1000) As String
+        ' Holds the rewritten lines, the existing file plus the inserted record.
+        Dim temparray As New List(Of String)
         Dim fileExistOld As Boolean
         Dim curStrFromFile As String
         Dim notDuplContent As Boolean = False
@@ -563,19 +562,22 @@ Partial Public Class Player
         ' twice.
         If fileExistOld Then
             evlfileReader = My.Computer.FileSystem.OpenTextFileReader(fileName)
-            countdupstr = 0
-            curStrFromFile = evlfileReader.ReadLine
-            While curStrFromFile <> "end"
-                temparray(countdupstr) = curStrFromFile
-                countdupstr = countdupstr + 1
-                If curStrFromFile.Equals(curRecEvalGroup) Then
-                    notDuplContent = True
-                    temparray(countdupstr) = curRecCurInfo
-                    countdupstr = countdupstr + 1
-                End If
+            Try
+                countdupstr = 0
                 curStrFromFile = evlfileReader.ReadLine
-            End While
-            evlfileReader.Close()
+                While curStrFromFile <> "end"
+                    temparray.Add(curStrFromFile)
+                    countdupstr = countdupstr + 1
+                    If curStrFromFile.Equals(curRecEvalGroup) Then
+                        notDuplContent = True
+                        temparray.Add(curRecCurInfo)
+                        countdupstr = countdupstr + 1
+                    End If
+                    curStrFromFile = evlfileReader.ReadLine
+                End While
+            Finally
+                evlfileReader.Close()
+            End Try
 
 
             ' Output goes to SaveFileDialog1.FileName, the same path that eval_mark2 passes in as

@@ -38,9 +38,9 @@ Partial Public Class Player
             ' The chosen path becomes VIPfilenameBase. StopAndSavePres later builds the .vip, .ppt
             ' and .wmv paths from this base name.
             VIPfilenameBase = SaveFileDialog1.FileName
-            ' The last four characters are dropped when the name contains ".vip". For example,
+            ' The last four characters are dropped when the name ends with ".vip". For example,
             ' "C:\talks\demo.vip" becomes "C:\talks\demo".
-            If VIPfilenameBase.ToLower.Contains(".vip") Then
+            If VIPfilenameBase.ToLower.EndsWith(".vip") Then
                 VIPfilenameBase = VIPfilenameBase.Substring(0, VIPfilenameBase.Length - 4)
             End If
 
@@ -159,7 +159,7 @@ Partial Public Class Player
 
             ' Only the bare name is written, so the three files are found beside each other. For
             ' example, "C:\talks\demo" gives "demo", which produces the lines "demo.wmv" and
-            ' "demo.ppt".
+            ' "demo.ppt" (or "demo.pptx", after the deck's own extension).
             Dim idx As Integer = VIPfilenameBase.LastIndexOf(Path.DirectorySeparatorChar)
             Dim name As String = VIPfilenameBase
             If idx > -1 Then
@@ -167,16 +167,16 @@ Partial Public Class Player
             End If
 
             fso.WriteLine(name + ".wmv")
-            fso.WriteLine(name + ".ppt")
+            fso.WriteLine(name + Path.GetExtension(opptfile2))
 
             Dim i As Integer
             Dim timeSec As Integer
             ' Slide times sit in time_vip_arr(1) to time_vip_arr(b - 1), because b is the next
             ' free slot. Each value is m_seconds at a slide change; for example, 75 is written as
-            ' "01:15".
+            ' "01:15" and 3675 as "61:15".
             For i = 1 To b - 1 Step 1
                 timeSec = time_vip_arr(i)
-                fso.WriteLine(Date.MinValue.AddSeconds(timeSec).ToString("mm:ss"))
+                fso.WriteLine((timeSec \ 60).ToString("00") & ":" & (timeSec Mod 60).ToString("00"))
             Next i
             fso.WriteLine("stop")
 
@@ -191,15 +191,15 @@ Partial Public Class Player
             fso.WriteLine("EvalGroup=Group 3")
             fso.Close()
 
-            ' Old files at the target are deleted first, because CopyFile without the overwrite
-            ' flag throws when the destination exists.
-            If My.Computer.FileSystem.FileExists(VIPfilenameBase + ".ppt") Then
-                My.Computer.FileSystem.DeleteFile(VIPfilenameBase + ".ppt")
+            ' opptfile2 is copied over any old copy as the recording's slides file under the
+            ' chosen base name, keeping its extension. Saved under its own name, it is already in
+            ' place and kept.
+            If String.Compare(Path.GetFullPath(opptfile2), Path.GetFullPath(VIPfilenameBase + Path.GetExtension(opptfile2)), True) <> 0 Then
+                My.Computer.FileSystem.CopyFile(opptfile2, VIPfilenameBase + Path.GetExtension(opptfile2), True)
             End If
 
-            ' opptfile2 is copied as the recording's slides file under the chosen base name.
-            My.Computer.FileSystem.CopyFile(opptfile2, VIPfilenameBase + ".ppt")
-
+            ' An old video at the target is deleted first, because CopyFile without the overwrite
+            ' flag throws when the destination exists.
             If My.Computer.FileSystem.FileExists(VIPfilenameBase + ".wmv") Then
                 My.Computer.FileSystem.DeleteFile(VIPfilenameBase + ".wmv")
             End If
@@ -215,9 +215,11 @@ Partial Public Class Player
             Strt.Start()
 
         Catch ex As Exception
-            ' On any failure the form goes back to its state before preview: source pickers and
-            ' the preview button are on, the presentation is closed, and the other buttons are
-            ' off.
+            ' On any failure the error is shown and the form goes back to its state before
+            ' preview: tabs can be changed, source pickers and the preview button are on, the
+            ' presentation is closed, and the other buttons are off.
+            MsgBox("An error occurred during the recording. Please try again!", MsgBoxStyle.Critical, APP_NAME)
+            disableTabSelection = False
             cboVideoSource.Enabled = True
             cboAudioSource.Enabled = True
             cboAudioInputLine.Enabled = True
@@ -337,11 +339,12 @@ Partial Public Class Player
             Else
                 oPPTPres.SlideShowWindow.View.Next()
                 ' The time is recorded after Next, using the current m_seconds. Any exception, for
-                ' example when no show window exists, is ignored and the click does nothing.
+                ' example when no show window exists, is shown.
                 time_vip_arr(b) = m_seconds
                 b = b + 1
             End If
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, APP_NAME)
         End Try
     End Sub
 
@@ -503,6 +506,8 @@ Partial Public Class Player
             End If
 
             Dim evalGroup As String = GetEvalGroup()
+            ' Group 4 without its aspects has been warned about and is not saved.
+            If evalGroup = "Group 4" Then Exit Sub
             Dim saveto As String = GetSaveTo()
 
             Dim line As String

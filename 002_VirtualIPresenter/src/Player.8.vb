@@ -28,7 +28,7 @@ Partial Public Class Player
         'Disable combo
         AudioDeviceCombo.Enabled = False
         ' Both combos stay disabled while recording; initMobilePage re-enables them after the
-        ' encoder stops or when stopping throws.
+        ' encoder stops or when stopping throws, and Mobile_OpenVIPFile when starting throws.
         UserInputPinCombo.Enabled = False
 
 
@@ -247,6 +247,8 @@ Partial Public Class Player
                 disableTabSelection = False
                 StopPlayer(Mobil_AxWindowsMediaPlayer, Mobil_Duration, Mobil_DurationTimer)
                 Mobil_OpenVIPPresBtn.Enabled = True
+                AudioDeviceCombo.Enabled = True
+                UserInputPinCombo.Enabled = True
                 Mobil_StopBtn.Enabled = False
 
                 If (Not oPPTPres Is Nothing) Then oPPTPres.Close()
@@ -363,12 +365,13 @@ Partial Public Class Player
                     ' list that SelectedIndexChanged turns into columns.
                     ViewEval_SelectTypesCombo.Items.Add(heading.Substring(9))
                 Else
-                    ' A group's row list is created at its first data row. heading_index keeps the
+                    ' Row lists are created at a data row, one for each heading up to the latest, so
+                    ' an earlier heading with no rows gets an empty list. heading_index keeps the
                     ' index returned by the latest headingList.Add, so rows join the most recent
                     ' heading.
-                    If (dataList.Count < headingList.Count) Then
+                    While (dataList.Count < headingList.Count)
                         dataList.Add(New System.Collections.ArrayList())
-                    End If
+                    End While
                     Dim temp As System.Collections.ArrayList = CType(dataList.Item(heading_index), System.Collections.ArrayList)
                     temp.Add(heading)
                 End If

@@ -254,8 +254,8 @@ Partial Public Class Player
     ''' Merges an .evl file into headingList and dataList. Sections start with a heading line that
     ''' begins with a space, are followed by data lines, and the file ends with a line reading
     ''' "end". Data under a heading already seen is appended to that heading's list. A new heading
-    ''' gets its own list and an entry in ViewEval_SelectTypesCombo. The first line must be a
-    ''' heading or "end".
+    ''' gets its own list and an entry in ViewEval_SelectTypesCombo. Lines before the first
+    ''' heading are skipped.
     ''' </summary>
     Private Sub ViewEval_AppendBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ViewEval_AppendBtn.Click
         Dim line As String = ""
@@ -312,6 +312,8 @@ Partial Public Class Player
                             data.Add(line)
                             line = fileReader.ReadLine()
                         End While
+                    Else
+                        line = fileReader.ReadLine()
                     End If
                 End While
 
@@ -324,6 +326,7 @@ Partial Public Class Player
                 ' selected, so SelectedIndexChanged fires for the new data.
                 ViewEval_SelectTypesCombo.SelectedIndex = 0
             Catch ex As Exception
+                If Not fileReader Is Nothing Then fileReader.Close()
                 MessageBox.Show(ex.Message, "Warning", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             End Try
         End If
@@ -471,6 +474,7 @@ Partial Public Class Player
 
                 FileClose()
             Catch ex As Exception
+                FileClose()
                 MsgBox(ex.Message)
             End Try
         End If
