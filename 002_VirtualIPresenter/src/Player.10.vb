@@ -315,7 +315,7 @@ Partial Public Class Player
 
                 Dim idx As Integer
                 Dim filenameXxtX As String
-                ' Only the bare name is written, so the .vip refers to its .wmv and .ppt as
+                ' Only the bare name is written, so the .vip refers to its .wmv and deck as
                 ' files in the same folder; "C:\talks\intro" gives "intro".
                 idx = VIPfilenameBase.LastIndexOf(Path.DirectorySeparatorChar)
 

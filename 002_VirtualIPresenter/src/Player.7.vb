@@ -35,7 +35,7 @@ Partial Public Class Player
         SaveFileDialog1.FileName = ""
         Dim ReturnVal As DialogResult = SaveFileDialog1.ShowDialog
         If ReturnVal = Windows.Forms.DialogResult.OK Then
-            ' The chosen path becomes VIPfilenameBase. StopAndSavePres later builds the .vip, .ppt
+            ' The chosen path becomes VIPfilenameBase. StopAndSavePres later builds the .vip, deck
             ' and .wmv paths from this base name.
             VIPfilenameBase = SaveFileDialog1.FileName
             ' The last four characters are dropped when the name ends with ".vip". For example,
