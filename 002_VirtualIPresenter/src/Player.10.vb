@@ -348,16 +348,10 @@ Partial Public Class Player
 
                 f2.Close()
 
-                ' The user's own deck and video are copied over any old copy and kept; the deck
-                ' keeps its extension, .ppt or .pptx. Saved under its own name, a file is already
-                ' in place.
-                If String.Compare(Path.GetFullPath(opptfile2), Path.GetFullPath(VIPfilenameBase & Path.GetExtension(opptfile2)), True) <> 0 Then
-                    My.Computer.FileSystem.CopyFile(opptfile2, VIPfilenameBase & Path.GetExtension(opptfile2), True)
-                End If
-
-                If String.Compare(Path.GetFullPath(originalWmv), Path.GetFullPath(VIPfilenameBase & ".wmv"), True) <> 0 Then
-                    My.Computer.FileSystem.CopyFile(originalWmv, VIPfilenameBase & ".wmv", True)
-                End If
+                ' The user's own deck and video are copied and kept; the deck keeps its
+                ' extension, .ppt or .pptx.
+                CopyUnlessSameFile(opptfile2, VIPfilenameBase & Path.GetExtension(opptfile2))
+                CopyUnlessSameFile(originalWmv, VIPfilenameBase & ".wmv")
             Catch ex As Exception
                 MsgBox("An error occurred during the recording. Please try again!", MsgBoxStyle.Critical, APP_NAME)
             End Try
@@ -376,6 +370,16 @@ Partial Public Class Player
     Private Sub CreateFromVideo_DurationTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CreateFromVideo_DurationTimer.Tick
         CreateFromVideo_TimeLabel.Text = Date.MinValue.AddSeconds(m_seconds).ToString("mm:ss")
         m_seconds += 1
+    End Sub
+
+    ''' <summary>
+    ''' Copies a file the user chose over any old copy at target. Saved under its own name, the
+    ''' file is already in place and is left as it is.
+    ''' </summary>
+    Private Sub CopyUnlessSameFile(ByVal source As String, ByVal target As String)
+        If String.Compare(Path.GetFullPath(source), Path.GetFullPath(target), True) <> 0 Then
+            My.Computer.FileSystem.CopyFile(source, target, True)
+        End If
     End Sub
 
 End Class

@@ -191,12 +191,9 @@ Partial Public Class Player
             fso.WriteLine("EvalGroup=Group 3")
             fso.Close()
 
-            ' opptfile2 is copied over any old copy as the recording's slides file under the
-            ' chosen base name, keeping its extension. Saved under its own name, it is already in
-            ' place and kept.
-            If String.Compare(Path.GetFullPath(opptfile2), Path.GetFullPath(VIPfilenameBase + Path.GetExtension(opptfile2)), True) <> 0 Then
-                My.Computer.FileSystem.CopyFile(opptfile2, VIPfilenameBase + Path.GetExtension(opptfile2), True)
-            End If
+            ' opptfile2 is copied as the recording's slides file under the chosen base name,
+            ' keeping its extension.
+            CopyUnlessSameFile(opptfile2, VIPfilenameBase + Path.GetExtension(opptfile2))
 
             ' An old video at the target is deleted first, because CopyFile without the overwrite
             ' flag throws when the destination exists.
