@@ -90,11 +90,17 @@ Public Class ManageEvaluationsTests
     Public Sub HeadingWithoutRecordsKeepsTheNextGroupsRecordsApart()
         Dim p As Player = OpenPlayer("ViewEval")
         Try
-            ClickWithFile(p, "ViewEval_OpenBtn", WriteEvl(Talks.Take(4).Concat({" Group 2;Technical Content;Presentation Clarity;Misc. Marks"}).Concat(Talks.Skip(4)).ToArray))
+            Dim empty As String() = {" Group 2;Technical Content;Presentation Clarity;Misc. Marks"}
+            ClickWithFile(p, "ViewEval_OpenBtn", WriteEvl(empty.Concat(Talks.Take(4)).Concat(empty).Concat(Talks.Skip(4).Take(2)).Concat(empty).Concat({"end"}).ToArray))
 
+            Assert.Empty(Records(p))
+            Dim combo As ComboBox = Member(p, "ViewEval_SelectTypesCombo")
+            combo.SelectedIndex = 1
             Assert.Equal(Talks.Skip(1).Take(3).ToArray, Records(p))
-            CType(Member(p, "ViewEval_SelectTypesCombo"), ComboBox).SelectedIndex = 2
+            combo.SelectedIndex = 3
             Assert.Equal({"3/3/2024 11:00 AM;Cy;Intro;T-01;4;good"}, Records(p))
+            combo.SelectedIndex = 4
+            Assert.Empty(Records(p))
         Finally
             p.Close() : p.Dispose()
         End Try

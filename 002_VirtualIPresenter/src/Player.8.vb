@@ -361,17 +361,14 @@ Partial Public Class Player
                 Dim data As String() = heading.Split(";")
                 If (heading.StartsWith(" ")) Then
                     heading_index = headingList.Add(heading)
+                    dataList.Add(New System.Collections.ArrayList())
                     ' The heading text after its first nine characters is the ";"-separated aspect
                     ' list that SelectedIndexChanged turns into columns.
                     ViewEval_SelectTypesCombo.Items.Add(heading.Substring(9))
                 Else
-                    ' Row lists are created at a data row, one for each heading up to the latest, so
-                    ' an earlier heading with no rows gets an empty list. heading_index keeps the
-                    ' index returned by the latest headingList.Add, so rows join the most recent
-                    ' heading.
-                    While (dataList.Count < headingList.Count)
-                        dataList.Add(New System.Collections.ArrayList())
-                    End While
+                    ' Each heading's row list is created with it, so a heading with no rows keeps an
+                    ' empty list. heading_index keeps the index returned by the latest
+                    ' headingList.Add, so rows join the most recent heading.
                     Dim temp As System.Collections.ArrayList = CType(dataList.Item(heading_index), System.Collections.ArrayList)
                     temp.Add(heading)
                 End If
@@ -520,8 +517,8 @@ Partial Public Class Player
     ''' <summary>
     ''' Resets the summary grid to two header rows over 2 + 4 × aspects columns. It then parses
     ''' every row of the selected group into evaluators, titles, ids and marks, with one list of
-    ''' clamped integer marks per row. Returns False on a non-integer mark or any exception, and
-    ''' callers then add no summary rows.
+    ''' clamped integer marks per row. Returns False on a non-integer mark, any exception or a group
+    ''' with no rows, and callers then add no summary rows.
     ''' </summary>
     Private Function BuildEvalSummary(ByVal summaryBy As String) As Boolean
         ViewEval_EvalSummary.Columns.Clear()
@@ -669,7 +666,7 @@ Partial Public Class Player
            
         summary_col = Nothing
 
-        Return True
+        Return evaluateList.Count > 0
 
 
     End Function
