@@ -307,7 +307,8 @@ Partial Public Class Player
 
                         line = fileReader.ReadLine()
                         ' Collects data lines until "end" or the next heading. The outer loop then
-                        ' resumes on that same line, which is why it never reads a line itself.
+                        ' resumes on that same line; it reads a line itself only past a line that is
+                        ' not a heading.
                         While CType(line, String) <> "end" And Not CType(line, String).StartsWith(" ")
                             data.Add(line)
                             line = fileReader.ReadLine()
