@@ -165,16 +165,16 @@ namespace Intel.GSTag.WinControls.StarRating {
 			if( _onImages == null ) throw new ArgumentNullException( "OnImages", "Can not be null." );
 			
 			//For This function number of On images loaded must be same as _startCount
-			System.Drawing.Bitmap[] arrOlderonmages = _onImages;
+			System.Drawing.Bitmap[] oldOnImages = _onImages;
 			// Pads or trims to _starCount; with 2 images and 5 stars, slots 0 and 1 are copied and
 			// slots 2 to 4 reuse image 0.
 			_onImages = new System.Drawing.Bitmap[_starCount];
 
 			for (int i = 0; i < _starCount; ++i) {
-				if (i < arrOlderonmages.Length)
-					_onImages[i] = arrOlderonmages[i];
+				if (i < oldOnImages.Length)
+					_onImages[i] = oldOnImages[i];
 				else
-					_onImages[i] = arrOlderonmages[0];
+					_onImages[i] = oldOnImages[0];
 			}
 		}
 		

@@ -338,7 +338,7 @@ Partial Public Class Player
     ''' the grid and summary.
     ''' </summary>
     Private Sub openEval()
-        Dim heading As String = "", heading_index As Integer = 0
+        Dim line As String = "", heading_index As Integer = 0
         OpenFile.Filter = "Evaluation File (*.evl)|*.evl"
         OpenFile.FileName = ""
 
@@ -355,24 +355,23 @@ Partial Public Class Player
 
             openEvalName = OpenFile.FileName
             fileReader = My.Computer.FileSystem.OpenTextFileReader(openEvalName)
-            heading = fileReader.ReadLine()
+            line = fileReader.ReadLine()
 
-            While (heading <> "end")
-                Dim data As String() = heading.Split(";")
-                If (heading.StartsWith(" ")) Then
-                    heading_index = headingList.Add(heading)
+            While (line <> "end")
+                If (line.StartsWith(" ")) Then
+                    heading_index = headingList.Add(line)
                     dataList.Add(New System.Collections.ArrayList())
                     ' The heading text after its first nine characters is the ";"-separated aspect
                     ' list that SelectedIndexChanged turns into columns.
-                    ViewEval_SelectTypesCombo.Items.Add(heading.Substring(9))
+                    ViewEval_SelectTypesCombo.Items.Add(line.Substring(9))
                 Else
                     ' Each heading's row list is created with it, so a heading with no rows keeps an
                     ' empty list. heading_index keeps the index returned by the latest
                     ' headingList.Add, so rows join the most recent heading.
                     Dim temp As System.Collections.ArrayList = CType(dataList.Item(heading_index), System.Collections.ArrayList)
-                    temp.Add(heading)
+                    temp.Add(line)
                 End If
-                heading = fileReader.ReadLine()
+                line = fileReader.ReadLine()
             End While
 
             fileReader.Close()
@@ -528,7 +527,7 @@ Partial Public Class Player
         ' Stdev for each aspect.
         Dim merge_col As Integer = 2 + aspects.Length * 4
 
-        Dim i, j, row_index, column_index As Integer
+        Dim i, j, start_column, column_index As Integer
         Dim merged_cell As HMergedCell
         Dim summary_col As DataGridViewColumn
 
@@ -544,33 +543,33 @@ Partial Public Class Player
         ViewEval_EvalSummary.Rows.Add(2)
 
         'merge cell (0 to 1, 0)
-        row_index = 0
+        start_column = 0
         ' The first two header cells are merged cells whose left and right columns are both their
         ' own column.
         For i = 0 To 1
-            For j = row_index To row_index + 1 - 1
+            For j = start_column To start_column + 1 - 1
                 ViewEval_EvalSummary.Rows(0).Cells.Item(j) = New HMergedCell
                 merged_cell = ViewEval_EvalSummary.Rows(0).Cells.Item(j)
-                merged_cell.LeftColumn = row_index
-                merged_cell.RightColumn = row_index + 0
+                merged_cell.LeftColumn = start_column
+                merged_cell.RightColumn = start_column + 0
             Next
-            row_index = row_index + 1
+            start_column = start_column + 1
         Next
 
 
         'merge cell (fixed width, 3) 
 
-        row_index = 2
+        start_column = 2
         ' Each aspect's four cells share one LeftColumn and a RightColumn three further on; with
         ' two aspects these spans are 2–5 and 6–9.
         For i = 0 To aspects.Length - 1
-            For j = row_index To row_index + 4 - 1
+            For j = start_column To start_column + 4 - 1
                 ViewEval_EvalSummary.Rows(0).Cells.Item(j) = New HMergedCell
                 merged_cell = ViewEval_EvalSummary.Rows(0).Cells.Item(j)
-                merged_cell.LeftColumn = row_index
-                merged_cell.RightColumn = row_index + 3
+                merged_cell.LeftColumn = start_column
+                merged_cell.RightColumn = start_column + 3
             Next
-            row_index = row_index + 4
+            start_column = start_column + 4
         Next
 
         'fill cell value
@@ -584,15 +583,15 @@ Partial Public Class Player
             column_index = column_index + 4
         Next
 
-        row_index = 0
+        start_column = 0
         For i = 0 To merge_col - 1
-            For j = row_index To row_index + 1 - 1
+            For j = start_column To start_column + 1 - 1
                 ViewEval_EvalSummary.Rows(1).Cells.Item(j) = New HMergedCell
                 merged_cell = ViewEval_EvalSummary.Rows(1).Cells.Item(j)
-                merged_cell.LeftColumn = row_index
-                merged_cell.RightColumn = row_index + 0
+                merged_cell.LeftColumn = start_column
+                merged_cell.RightColumn = start_column + 0
             Next
-            row_index = row_index + 1
+            start_column = start_column + 1
         Next
 
         j = 2

@@ -308,34 +308,34 @@ Partial Public Class Player
                 VIPfilenameBase = VIPfilenameBase.Substring(0, VIPfilenameBase.Length - 4)
             End If
 
-            Dim outm2 As Integer
+            Dim timeSec As Integer
             Try
                 Dim f2 As StreamWriter
                 f2 = New StreamWriter(VIPfilenameBase & ".vip")
 
                 Dim idx As Integer
-                Dim filenameXxtX As String
+                Dim name As String
                 ' Only the bare name is written, so the .vip refers to its .wmv and deck as
                 ' files in the same folder; "C:\talks\intro" gives "intro".
                 idx = VIPfilenameBase.LastIndexOf(Path.DirectorySeparatorChar)
 
-                filenameXxtX = VIPfilenameBase
+                name = VIPfilenameBase
                 If idx > -1 Then
-                    filenameXxtX = VIPfilenameBase.Substring(idx + 1)
+                    name = VIPfilenameBase.Substring(idx + 1)
                 End If
 
                 ' Layout: video name, deck name, one mm:ss line per slide change, "stop",
                 ' title, ID, then a group line.
-                f2.WriteLine(filenameXxtX & ".wmv")
-                f2.WriteLine(filenameXxtX & Path.GetExtension(opptfile2))
+                f2.WriteLine(name & ".wmv")
+                f2.WriteLine(name & Path.GetExtension(opptfile2))
 
                 ' With b = 3, slots 1 and 2 are written; with no advances (b = 1) no time
                 ' lines appear.
                 For ik = 1 To b - 1
-                    outm2 = time_vip_arr(ik)
+                    timeSec = time_vip_arr(ik)
                     ' Seconds become a minutes:seconds string, e.g. 75 gives "01:15" and 3675
                     ' gives "61:15".
-                    f2.WriteLine((outm2 \ 60).ToString("00") & ":" & (outm2 Mod 60).ToString("00"))
+                    f2.WriteLine((timeSec \ 60).ToString("00") & ":" & (timeSec Mod 60).ToString("00"))
                 Next
 
                 f2.WriteLine("stop")

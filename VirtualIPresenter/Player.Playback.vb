@@ -171,22 +171,22 @@ Partial Public Class Player
         ' just skips that tick.
         Try
             Dim OCurrentPositionMsec As Integer
-            Dim OTotalLengthSec As Integer
+            Dim OTotalLengthMsec As Integer
             Dim TempTimer As String
             Dim TimerWalker As Integer
             Dim minutes As Integer
             Dim seconds As Integer
             Dim moment As Integer
-            Dim momento As Integer
+            Dim nextMoment As Integer
             Dim i As Integer
-            ' Both values are in milliseconds, despite the name OTotalLengthSec.
+            ' Both values are in milliseconds.
             OCurrentPositionMsec = Convert.ToInt32(player.Ctlcontrols.currentPosition * 1000)
-            OTotalLengthSec = Convert.ToInt32(player.currentMedia.duration * 1000)
+            OTotalLengthMsec = Convert.ToInt32(player.currentMedia.duration * 1000)
 
             ' Change the playBar scroll value acording to the current time
-            If OTotalLengthSec > 0 And Not playBar Is Nothing Then
+            If OTotalLengthMsec > 0 And Not playBar Is Nothing Then
                 ' The bar runs from 0 to 100; for example, 30000 ms of 120000 gives 25.
-                playBar.Value = Convert.ToInt32(CDbl(OCurrentPositionMsec * 100) / CDbl(OTotalLengthSec))
+                playBar.Value = Convert.ToInt32(OCurrentPositionMsec * 100 / OTotalLengthMsec)
             End If
 
             timerLabel.Text = player.Ctlcontrols.currentPositionString
@@ -200,7 +200,7 @@ Partial Public Class Player
             ' After a seek, finds the interval holding total and rebuilds the slide position from
             ' the first slide with i Next calls.
             If PlayBarScrolled = True Then
-                momento = 1
+                nextMoment = 1
                 For i = 1 To tr - 1
 
                     TempTimer = TimerReader(i)
@@ -224,7 +224,7 @@ Partial Public Class Player
                         minutes = TempTimer.Substring(0, TimerWalker)
                         seconds = TempTimer.Substring(TimerWalker + 1)
 
-                        momento = minutes * 60 + seconds
+                        nextMoment = minutes * 60 + seconds
 
                         ' With ascending times this only happens at i = 1, when the position is
                         ' before the first timestamp; the deck stays on slide one.
@@ -238,7 +238,7 @@ Partial Public Class Player
                         ' Example: TimerReader(1) = "0:10", TimerReader(2) = "0:30", total = 15.
                         ' The deck goes to First plus one Next, and a = 1, so normal play next
                         ' fires at TimerReader(2).
-                        If total >= moment And total < momento Then
+                        If total >= moment And total < nextMoment Then
 
                             oPPTPres.SlideShowWindow.View.First()
 
@@ -254,8 +254,8 @@ Partial Public Class Player
                         End If
 
                         ' A position exactly on the next boundary fails the test above (<
-                        ' momento), so it is handled here by one extra advance.
-                        If total = momento Then
+                        ' nextMoment), so it is handled here by one extra advance.
+                        If total = nextMoment Then
                             oPPTPres.SlideShowWindow.View.First()
 
                             For j = 1 To i + 1
