@@ -621,7 +621,7 @@ Partial Public Class Player
 
 
         ' Mute all lines on the playback mixer device.
-        If OS = 1 Then
+        If OS = OSTypes.WindowsXP Then
             For Each md As MixerDetail In mMixers.Playback.Devices
 
                 ' Setting DeviceId changes which device UserLines lists, so each playback device
@@ -664,7 +664,7 @@ Partial Public Class Player
 
     Private Sub AudioDeviceCombo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AudioDeviceCombo.SelectedIndexChanged
 
-        ' Points mMixers.Recording at the device whose name matches the chosen entry. When OS = 1,
+        ' Points mMixers.Recording at the device whose name matches the chosen entry. When OS = OSTypes.WindowsXP,
         ' it also lists that device's input lines and preselects a selectable line whose name
         ' contains "mix", falling back to the first line.
         If Not mMixers Is Nothing Then
@@ -678,7 +678,7 @@ Partial Public Class Player
             Next
 
 
-            If OS = 1 Then
+            If OS = OSTypes.WindowsXP Then
                 Dim mixLineSelected As Boolean = False
                 For Each l As MixerLine In mMixers.Recording.UserLines
 

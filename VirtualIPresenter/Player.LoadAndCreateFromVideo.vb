@@ -148,15 +148,15 @@ Partial Public Class Player
         ctrlPluginInfoMgr = WMEnc.DeviceControlPluginInfoManager
 
         ' For each device-type plugin that reports resources, its items go to the audio combo
-        ' when MediaType is 1 and to the video combo when it is 2.
+        ' when MediaType is WMENC_AUDIO and to the video combo when it is WMENC_VIDEO.
         For i As Integer = 0 To SrcPluginInfMgr.Count - 1
             pluginInf = SrcPluginInfMgr.Item(i)
             If pluginInf.SchemeType = "DEVICE" And pluginInf.Resources = True Then
                 For j = 0 To pluginInf.Count - 1
-                    If pluginInf.MediaType = 1 Then
+                    If pluginInf.MediaType = WMEncoderLib.WMENC_SOURCE_TYPE.WMENC_AUDIO Then
                         cboAudioSource.Items.Add(pluginInf.Item(j))
                     End If
-                    If pluginInf.MediaType = 2 Then
+                    If pluginInf.MediaType = WMEncoderLib.WMENC_SOURCE_TYPE.WMENC_VIDEO Then
                         cboVideoSource.Items.Add(pluginInf.Item(j))
                     End If
                 Next

@@ -615,10 +615,10 @@ Partial Public Class Player
         chk.ShowDialog()
     End Sub
     Private Sub Menu_VIPHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_VIPHelp.Click
-        ' With OS = 1, the help file embedded in the executable is copied beside it, only if the
-        ' copy is missing, and then opened through the shell. With OS = 2 the support page is
+        ' With OS = OSTypes.WindowsXP, the help file embedded in the executable is copied beside it, only if the
+        ' copy is missing, and then opened through the shell. With OS = OSTypes.Windows7 the support page is
         ' opened in the browser. Any other OS value does nothing.
-        If OS = 1 Then 'win
+        If OS = OSTypes.WindowsXP Then 'win
             'Copy docs
             Dim name As String = "vip-help.chm"
 
@@ -659,14 +659,14 @@ Partial Public Class Player
             System.Diagnostics.Process.Start(path & "\" & name)
         End If
 
-        If OS = 2 Then 'Mac
+        If OS = OSTypes.Windows7 Then 'Mac
             System.Diagnostics.Process.Start("http://www.slideshow-vendor.example/support/")
         End If
     End Sub
 
     ''' <summary>
     ''' Creates the mixer on first use, points its recording side at the device whose name matches
-    ''' the chosen source, and refills cboAudioInputLine. With OS = 1, a line that supports
+    ''' the chosen source, and refills cboAudioInputLine. With OS = OSTypes.WindowsXP, a line that supports
     ''' selection and whose name contains "mic" (in any case) is preselected, the last such line
     ''' winning. Otherwise the first line is chosen. Setting the selection fires
     ''' cboAudioInputLine_SelectedIndexChanged, which applies it to the mixer.
@@ -685,7 +685,7 @@ Partial Public Class Player
         Next
 
         'VIP Microphone Audio Line
-        If OS = 1 Then
+        If OS = OSTypes.WindowsXP Then
             Dim match As Boolean = False
 
             For Each ln As WaveLib.AudioMixer.MixerLine In create_mixer.Recording.UserLines

@@ -636,7 +636,7 @@ Partial Public Class Player
         Dim md As WaveLib.AudioMixer.MixerDetail
         For Each md In allMixers.Playback.Devices
             allMixers.Playback.DeviceId = md.DeviceId
-            If OS = 1 Then
+            If OS = OSTypes.WindowsXP Then
                 For Each ml As WaveLib.AudioMixer.MixerLine In allMixers.Playback.UserLines
                     If ml.ContainsMute And ml.Name.ToLower = "microphone" Then
                         ml.Mute = True
