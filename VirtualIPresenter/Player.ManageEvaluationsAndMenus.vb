@@ -18,23 +18,6 @@ Imports System.IO.Stream
 Partial Public Class Player
     Inherits System.Windows.Forms.Form
 
-#Region " Variables "
-
-    'Helps determine OS
-
-    '############################ View VIP Variables    
-
-#End Region ' Variables
-
-#Region " Create "
-#End Region ' Create
-
-#Region " View "
-#End Region ' View
-
-#Region " Mobile "
-#End Region ' Mobile
-
 #Region " Evaluation "
 
     ''' <summary>
@@ -481,10 +464,6 @@ Partial Public Class Player
         End If
     End Sub
 #End Region 'Export
-
-#End Region
-
-#Region " Close Even Checklist "
 
 #End Region
 

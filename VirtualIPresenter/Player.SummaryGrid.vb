@@ -6,14 +6,10 @@ Partial Public Class Player
     Inherits System.Windows.Forms.Form
 
 
-#Region "create_Integrations"
-
     ''' <summary>
     ''' Unlike the Friend fields, only code inside Player can reach this grid; other classes in the
     ''' assembly cannot read or fill it directly.
     ''' </summary>
     Private WithEvents ViewEval_EvalSummary As System.Windows.Forms.DataGridView
-
-#End Region
 
 End Class
