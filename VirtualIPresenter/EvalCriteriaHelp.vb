@@ -93,8 +93,6 @@ Public Class EvalCriteriaHelp
     Private Sub EvalCriteriaHelp_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
         Dim i As Integer
         i = 0
-        Dim j As Integer
-        j = 0
 
         BuildEvalSummary()
         ' With the two header rows this gives seven rows; the designer disallows the user's new

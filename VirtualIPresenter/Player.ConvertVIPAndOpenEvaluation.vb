@@ -451,7 +451,7 @@ Partial Public Class Player
             Dim list As System.Collections.ArrayList = CType(dataList.Item(ViewEval_SelectTypesCombo.SelectedIndex), System.Collections.ArrayList)
             index = 0
             While (index < list.Count)
-                Dim st As String = CType(list.Item(index).ToString, String)
+                Dim st As String = list.Item(index).ToString
                 ' Split fields fill the columns in order; a row with more fields than columns
                 ' makes Rows.Add throw.
                 EvalData.Rows.Add(st.Split(";"))

@@ -29,11 +29,9 @@ Partial Public Class Player
     ''' </summary>
     Private Sub buildSummaryForID()
         Dim ht As New Hashtable    'Stores all the summary information for the name key and the mark array value
-        ' Always 0, so every row of ids is processed.
-        Dim idIndex As Integer = 0
 
         'Process each name in the id array
-        For i As Integer = idIndex To ids.Length - 1
+        For i As Integer = 0 To ids.Length - 1
             Dim tempMarks As ArrayList
             'Must check to see if that name has already been investigated
             If ht.ContainsKey(ids(i)) Then
@@ -259,7 +257,6 @@ Partial Public Class Player
                 ' into the Catch.
                 line = fileReader.ReadLine()
                 While Not line = "end"
-                    Dim temp() As String = line.Split(";")
                     If line.StartsWith(" ") Then
                         'check if heading exists
                         Dim headingExists As Boolean = False
@@ -292,7 +289,7 @@ Partial Public Class Player
                         ' Collects data lines until "end" or the next heading. The outer loop then
                         ' resumes on that same line; it reads a line itself only past a line that is
                         ' not a heading.
-                        While CType(line, String) <> "end" And Not CType(line, String).StartsWith(" ")
+                        While line <> "end" And Not line.StartsWith(" ")
                             data.Add(line)
                             line = fileReader.ReadLine()
                         End While
@@ -337,7 +334,7 @@ Partial Public Class Player
                     For k = 0 To ViewEval_EvalView.Columns.Count - 1
                         ' An empty cell has a Nothing Value, so ToString throws here and the Catch
                         ' shows the message.
-                        Dim txt As String = CStr(ViewEval_EvalView.Item(k, l).Value.ToString)
+                        Dim txt As String = ViewEval_EvalView.Item(k, l).Value.ToString
 
                         ' ";" separates fields in the saved line, so it cannot stay inside a cell.
                         If txt.IndexOf(";") > -1 Then txt = txt.Replace(";", " ")
@@ -348,7 +345,7 @@ Partial Public Class Player
                         If k >= 4 And k Mod 2 = 0 Then
                             'mark missing
                             Dim mark As Integer
-                            If Integer.TryParse(CStr(txt), mark) Then
+                            If Integer.TryParse(txt, mark) Then
                                 If mark < 0 Then
                                     mark = 0
                                 ElseIf mark > 5 Then
@@ -415,21 +412,20 @@ Partial Public Class Player
                 Dim k As Integer = 0
                 Dim l As Integer = 0
                 For k = 0 To ViewEval_EvalView.Columns.Count - 1
-                    Dim line As String = ViewEval_EvalView.Columns(k).HeaderText + ","
-                    Print(nFileNum, line)
+                    Print(nFileNum, ViewEval_EvalView.Columns(k).HeaderText + ",")
                 Next
                 Print(nFileNum, vbCr)
 
                 For l = 0 To ViewEval_EvalView.Rows.Count - 1
                     For k = 0 To ViewEval_EvalView.Columns.Count - 1
-                        Dim txt As String = CStr(ViewEval_EvalView.Item(k, l).Value.ToString)
+                        Dim txt As String = ViewEval_EvalView.Item(k, l).Value.ToString
 
                         If txt.IndexOf(",") > -1 Then txt = txt.Replace(",", " ")
 
                         If k >= 4 And k Mod 2 = 0 Then
                             'mark missing
                             Dim mark As Integer
-                            If Integer.TryParse(CStr(txt), mark) Then
+                            If Integer.TryParse(txt, mark) Then
                                 If mark < 0 Then
                                     mark = 0
                                 ElseIf mark > 5 Then
@@ -450,8 +446,7 @@ Partial Public Class Player
                             End If
                         End If
 
-                        Dim line As String = txt + ","
-                        Print(nFileNum, line)
+                        Print(nFileNum, txt + ",")
                     Next
                     Print(nFileNum, vbCr)
                 Next
