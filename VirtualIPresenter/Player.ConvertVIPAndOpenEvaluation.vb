@@ -214,15 +214,15 @@ Partial Public Class Player
 
 
             'timereader
-            tr = 1
+            stopIndex = 1
             ' Remaining lines fill TimerReader from index 1 until a line equal to "stop", which is
             ' stored too and ends the list.
-            TimerReader(tr) = fileReader.ReadLine
-            While TimerReader(tr) <> "stop"
-                tr = tr + 1
-                TimerReader(tr) = fileReader.ReadLine
+            TimerReader(stopIndex) = fileReader.ReadLine
+            While TimerReader(stopIndex) <> "stop"
+                stopIndex = stopIndex + 1
+                TimerReader(stopIndex) = fileReader.ReadLine
             End While
-            a = 0
+            slidesAdvanced = 0
             ' The reader is closed before recording starts; the catch block closes it again.
             fileReader.Close()
 

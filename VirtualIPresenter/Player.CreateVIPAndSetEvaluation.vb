@@ -171,10 +171,10 @@ Partial Public Class Player
 
             Dim i As Integer
             Dim timeSec As Integer
-            ' Slide times sit in time_vip_arr(1) to time_vip_arr(b - 1), because b is the next
+            ' Slide times sit in time_vip_arr(1) to time_vip_arr(nextTimeSlot - 1), because nextTimeSlot is the next
             ' free slot. Each value is m_seconds at a slide change; for example, 75 is written as
             ' "01:15" and 3675 as "61:15".
-            For i = 1 To b - 1 Step 1
+            For i = 1 To nextTimeSlot - 1 Step 1
                 timeSec = time_vip_arr(i)
                 fso.WriteLine((timeSec \ 60).ToString("00") & ":" & (timeSec Mod 60).ToString("00"))
             Next i
@@ -296,13 +296,13 @@ Partial Public Class Player
         If isFullScreen Then
             ' A slide change within 2 seconds of the last recorded one is ignored. For example,
             ' with the last time at 40, a change at 41 gives 41 - 40 = 1 and is skipped, while 42
-            ' is recorded. The b > 1 test keeps the first change from being compared with the
+            ' is recorded. The nextTimeSlot > 1 test keeps the first change from being compared with the
             ' unused slot 0.
-            If (b > 1) And (m_seconds - time_vip_arr(b - 1) < 2) Then
+            If (nextTimeSlot > 1) And (m_seconds - time_vip_arr(nextTimeSlot - 1) < 2) Then
                 Exit Sub
             Else
-                time_vip_arr(b) = m_seconds
-                b = b + 1
+                time_vip_arr(nextTimeSlot) = m_seconds
+                nextTimeSlot = nextTimeSlot + 1
             End If
         Else
             ' Outside full-screen recording this handler records nothing.
@@ -316,8 +316,8 @@ Partial Public Class Player
         If isFullScreen Then
             ' Unlike SlideShowNextSlideBuild, every slide change is recorded here, with no
             ' 2-second filter.
-            time_vip_arr(b) = m_seconds
-            b = b + 1
+            time_vip_arr(nextTimeSlot) = m_seconds
+            nextTimeSlot = nextTimeSlot + 1
         Else
             If View_PlayBtn.Enabled And Not IsNothing(oPPTPres) Then
 
@@ -337,8 +337,8 @@ Partial Public Class Player
                 oPPTPres.SlideShowWindow.View.Next()
                 ' The time is recorded after Next, using the current m_seconds. Any exception, for
                 ' example when no show window exists, is shown.
-                time_vip_arr(b) = m_seconds
-                b = b + 1
+                time_vip_arr(nextTimeSlot) = m_seconds
+                nextTimeSlot = nextTimeSlot + 1
             End If
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, APP_NAME)

@@ -236,7 +236,7 @@ Partial Public Class Player
             m_seconds = 0
 
             ' Slide times are stored from slot 1, matching the stop handler's loop.
-            b = 1
+            nextTimeSlot = 1
 
             ' Disable Tab selection
             disableTabSelection = True
@@ -247,8 +247,8 @@ Partial Public Class Player
     ''' <summary>
     ''' Advances the slide show and records the elapsed second for that change. If the show is
     ''' already past the last slide, the deck is closed and the button disabled instead.
-    ''' Example: a click at 42 s with b = 1 stores time_vip_arr(1) = 42 and makes b 2. Any
-    ''' exception is shown; if it is thrown before the increment, b stays the same.
+    ''' Example: a click at 42 s with nextTimeSlot = 1 stores time_vip_arr(1) = 42 and makes nextTimeSlot 2. Any
+    ''' exception is shown; if it is thrown before the increment, nextTimeSlot stays the same.
     ''' </summary>
     Private Sub CreateFromVideo_NextSlideBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CreateFromVideo_NextSlideBtn.Click
         Try
@@ -263,9 +263,9 @@ Partial Public Class Player
             ' Times are recorded only while a session is active, which is while the stop
             ' button is enabled.
             If CreateFromVideo_StopRecBtn.Enabled Then
-                time_vip_arr(b) = Me.m_seconds
+                time_vip_arr(nextTimeSlot) = Me.m_seconds
             End If
-            b = b + 1
+            nextTimeSlot = nextTimeSlot + 1
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, APP_NAME)
         End Try
@@ -329,9 +329,9 @@ Partial Public Class Player
                 f2.WriteLine(name & ".wmv")
                 f2.WriteLine(name & Path.GetExtension(opptfile2))
 
-                ' With b = 3, slots 1 and 2 are written; with no advances (b = 1) no time
+                ' With nextTimeSlot = 3, slots 1 and 2 are written; with no advances (nextTimeSlot = 1) no time
                 ' lines appear.
-                For ik = 1 To b - 1
+                For ik = 1 To nextTimeSlot - 1
                     timeSec = time_vip_arr(ik)
                     ' Seconds become a minutes:seconds string, e.g. 75 gives "01:15" and 3675
                     ' gives "61:15".

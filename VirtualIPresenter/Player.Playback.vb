@@ -77,7 +77,7 @@ Partial Public Class Player
 
     ''' <summary>
     ''' Plays only when a media URL is set, and otherwise disables the timer so ticks do not run
-    ''' against an empty player. After a stop (st_ps = 0), a is reset so slide sync starts again
+    ''' against an empty player. After a stop (pauseState = 0), slidesAdvanced is reset so slide sync starts again
     ''' from the first timestamp; after a pause, the count is kept.
     ''' </summary>
     Private Sub ResumePlayer(ByVal player As AxWMPLib.AxWindowsMediaPlayer, ByVal timer As Timer)
@@ -87,14 +87,14 @@ Partial Public Class Player
         Else
             timer.Enabled = False
         End If
-        If st_ps = 0 Then
-            a = 0
+        If pauseState = 0 Then
+            slidesAdvanced = 0
         End If
     End Sub
 
     Private Sub PausePlayer(ByVal player As AxWMPLib.AxWindowsMediaPlayer)
         player.Ctlcontrols.pause()
-        st_ps = 1
+        pauseState = 1
     End Sub
 
     ''' <summary>
@@ -106,7 +106,7 @@ Partial Public Class Player
         timerLabel.Text = "00:00"
         timer.Enabled = False
         If Not playBar Is Nothing Then playBar.Value = 0
-        st_ps = 0
+        pauseState = 0
     End Sub
 
     ''' <summary>
@@ -201,7 +201,7 @@ Partial Public Class Player
             ' the first slide with i Next calls.
             If PlayBarScrolled = True Then
                 nextMoment = 1
-                For i = 1 To tr - 1
+                For i = 1 To stopIndex - 1
 
                     TempTimer = TimerReader(i)
                     TimerWalker = TempTimer.IndexOf(":")
@@ -230,13 +230,13 @@ Partial Public Class Player
                         ' before the first timestamp; the deck stays on slide one.
                         If total < moment Then
                             oPPTPres.SlideShowWindow.View.First()
-                            a = 0
+                            slidesAdvanced = 0
                             PlayBarScrolled = False
                             Exit For
                         End If
 
                         ' Example: TimerReader(1) = "0:10", TimerReader(2) = "0:30", total = 15.
-                        ' The deck goes to First plus one Next, and a = 1, so normal play next
+                        ' The deck goes to First plus one Next, and slidesAdvanced = 1, so normal play next
                         ' fires at TimerReader(2).
                         If total >= moment And total < nextMoment Then
 
@@ -247,7 +247,7 @@ Partial Public Class Player
                                 System.Threading.Thread.Sleep(10)
                             Next
 
-                            a = i
+                            slidesAdvanced = i
                             PlayBarScrolled = False
                             Exit For
 
@@ -263,7 +263,7 @@ Partial Public Class Player
                                 System.Threading.Thread.Sleep(10)
                             Next
 
-                            a = i + 1
+                            slidesAdvanced = i + 1
                             PlayBarScrolled = False
                             Exit For
 
@@ -286,14 +286,14 @@ Partial Public Class Player
             Else
                 ' Normal play compares the label text exactly with each timestamp, so entries must
                 ' use the same format as currentPositionString to ever match.
-                For i = 1 To tr - 1
+                For i = 1 To stopIndex - 1
 
-                    If timerLabel.Text = TimerReader(i) And a = i - 1 Then
+                    If timerLabel.Text = TimerReader(i) And slidesAdvanced = i - 1 Then
                         oPPTPres.SlideShowWindow.View.Next()
                         If withPreview And Not oPPTPresPreview Is Nothing Then
                             oPPTPresPreview.SlideShowWindow.View.Next()
                         End If
-                        a = a + 1
+                        slidesAdvanced = slidesAdvanced + 1
                     End If
                 Next
             End If
@@ -304,7 +304,7 @@ Partial Public Class Player
                 timerLabel.Text = "00:00"
                 timer.Enabled = False
                 If Not playBar Is Nothing Then playBar.Value = 0
-                st_ps = 0
+                pauseState = 0
                 oPPTPres.SlideShowWindow.View.First()
             End If
 

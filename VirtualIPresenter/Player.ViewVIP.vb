@@ -45,13 +45,13 @@ Partial Public Class Player
 
             View_AxWindowsMediaPlayer.URL = wmvFileNameReader
 
-            ' Timing lines are stored from index 1 upward. After the loop, tr points at the "stop"
-            ' line itself, so entries 1 through tr - 1 hold the real timings.
-            tr = 1
-            TimerReader(tr) = fileReader.ReadLine
-            While TimerReader(tr) <> "stop"
-                tr = tr + 1
-                TimerReader(tr) = fileReader.ReadLine
+            ' Timing lines are stored from index 1 upward. After the loop, stopIndex points at the "stop"
+            ' line itself, so entries 1 through stopIndex - 1 hold the real timings.
+            stopIndex = 1
+            TimerReader(stopIndex) = fileReader.ReadLine
+            While TimerReader(stopIndex) <> "stop"
+                stopIndex = stopIndex + 1
+                TimerReader(stopIndex) = fileReader.ReadLine
 
             End While
             ' The two lines right after "stop" are the title and ID shown on the form; both are
@@ -285,7 +285,7 @@ Partial Public Class Player
             ' last line has been consumed.
             View_TotalMarksLabel.Text = "0"
             fileReader.Close()
-            a = 0
+            slidesAdvanced = 0
             success = True
 
         End If
@@ -658,7 +658,7 @@ Partial Public Class Player
             Create_DurationTimer.Enabled = True
             m_seconds = 0
 
-            b = 1
+            nextTimeSlot = 1
         End If
 
     End Sub
@@ -740,7 +740,7 @@ Partial Public Class Player
         ' The counter is reset here, before the show runs, as well as in
         ' PreviewEncoder_OnStateChange.
         m_seconds = 0
-        b = 1
+        nextTimeSlot = 1
 
         ' Run starts the show. The pointer is hidden and keyboard accelerators are turned off, so
         ' shortcut keys do not act on the show while it is being recorded.

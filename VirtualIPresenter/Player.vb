@@ -240,7 +240,7 @@ Partial Public Class Player
     ''' </summary>
     Private fileReader As System.IO.StreamReader
     Private evlfileReader As System.IO.StreamReader
-    Private a, b As Integer
+    Private slidesAdvanced, nextTimeSlot As Integer
     ''' <summary>
     ''' Boolean fields start as False.
     ''' </summary>
@@ -258,7 +258,7 @@ Partial Public Class Player
     ''' Integer. Each holds at most 2,147,483,647 before overflow raises OverflowException under
     ''' default checking.
     ''' </summary>
-    Dim tr, st_ps, m_seconds As Integer
+    Dim stopIndex, pauseState, m_seconds As Integer
     Private VIPfilenameBase As String
 
     ''' <summary>
