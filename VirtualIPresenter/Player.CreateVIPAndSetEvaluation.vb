@@ -359,7 +359,7 @@ Partial Public Class Player
         Dim VidSrc_Preview As IWMEncVideoSource = SrcGrp_Preview.AddSource(WMENC_SOURCE_TYPE.WMENC_VIDEO)
         Dim proColl_Preview As IWMEncProfileCollection = Create_Preview_Encoder.ProfileCollection
         Dim pro_Preview As IWMEncProfile = proColl_Preview.Item(getSelectedProfile)
-        Dim srcAudPlugin_Preview As String
+        Dim meterDeviceName As String
 
         AudSrc_Preview.SetInput("Device://" & cboAudioSource.SelectedItem, "", "")
         VidSrc_Preview.SetInput("Device://" & cboVideoSource.SelectedItem, "", "")
@@ -370,13 +370,13 @@ Partial Public Class Player
 
         initAudioDevicesForCreateRecording()
 
-        For Each srcAudPlugin_Preview In Create_VolumeMeter.DeviceNames
+        For Each meterDeviceName In Create_VolumeMeter.DeviceNames
 
             ' The meter's device names need not match the encoder's exactly, so a name that equals
             ' or contains the chosen audio source is accepted. If several match, the last one is
             ' used.
-            If srcAudPlugin_Preview = cboAudioSource.SelectedItem Or srcAudPlugin_Preview.Contains(cboAudioSource.SelectedItem) Then
-                Create_VolumeMeter.SelectedDeviceName = srcAudPlugin_Preview
+            If meterDeviceName = cboAudioSource.SelectedItem Or meterDeviceName.Contains(cboAudioSource.SelectedItem) Then
+                Create_VolumeMeter.SelectedDeviceName = meterDeviceName
                 Create_VolumeMeter.VisualizerOn = True
 
 
@@ -422,13 +422,13 @@ Partial Public Class Player
     ''' validation fails, a message is shown but plain "Group 4" is still returned.
     ''' </summary>
     Private Function GetEvalGroup() As String
-        Dim EvalGroupStr As String = "Group 0"
+        Dim selectedGroup As String = "Group 0"
         If EvalGroup1RB.Checked Then
-            EvalGroupStr = "Group 1"
+            selectedGroup = "Group 1"
         ElseIf EvalGroup2RB.Checked Then
-            EvalGroupStr = "Group 2"
+            selectedGroup = "Group 2"
         ElseIf EvalGroup3RB.Checked Then
-            EvalGroupStr = "Group 3"
+            selectedGroup = "Group 3"
         ElseIf EvalGroup4RB.Checked Then
             Dim result As String = "Group 4"
             Dim v1 As String = CreateEval_TypeX_Combo1.Text()
@@ -444,10 +444,10 @@ Partial Public Class Player
                 result = result & ";" & v1 & ";" & v2 & ";" & v3 & ";" & v4
             End If
 
-            EvalGroupStr = result
+            selectedGroup = result
         End If
 
-        Return EvalGroupStr
+        Return selectedGroup
     End Function
 
     ''' <summary>
@@ -720,7 +720,7 @@ Partial Public Class Player
 
     End Sub
 
-    Private Sub TabControl1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabBar.SelectedIndexChanged
+    Private Sub TabBar_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabBar.SelectedIndexChanged
         ' The Create tab warns when no audio or video device is present. The ViP_Convert tab
         ' rebuilds the mixer lists. Any other tab stops a running preview.
         If TabBar.SelectedTab.Name = CreateVIP.Name Then

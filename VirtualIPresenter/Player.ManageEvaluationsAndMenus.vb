@@ -533,19 +533,19 @@ Partial Public Class Player
 
         End If
     End Sub
-    Private Sub AboutVIPToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Menu_About.Click
+    Private Sub Menu_About_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Menu_About.Click
         about.ShowDialog()
 
 
     End Sub
-    Private Sub OpenViPEvaluationToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Menu_OpenEval.Click
+    Private Sub Menu_OpenEval_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Menu_OpenEval.Click
         TabBar.SelectTab(ViewEval)
         openEval()
     End Sub
-    Private Sub CreateViPPresentationToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Menu_CreateVIP.Click
+    Private Sub Menu_CreateVIP_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Menu_CreateVIP.Click
         TabBar.SelectTab(CreateVIP)
     End Sub
-    Private Sub CreateViPEvaluationsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Menu_CreateEval.Click
+    Private Sub Menu_CreateEval_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Menu_CreateEval.Click
         TabBar.SelectTab(CreateEval)
         selectVIPFile()
     End Sub

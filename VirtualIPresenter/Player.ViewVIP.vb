@@ -34,13 +34,13 @@ Partial Public Class Player
             ' Only the folder part of the chosen path is kept. For example, "C:\talks\demo.vip"
             ' keeps "C:\talks\", so the video and slide names on the first two lines are resolved
             ' relative to the folder of the .vip file.
-            Dim fileNameWithPathOnly As String = OpenFile.FileName
-            Dim idx As Integer = fileNameWithPathOnly.LastIndexOf(IO.Path.DirectorySeparatorChar)
+            Dim directoryName As String = OpenFile.FileName
+            Dim idx As Integer = directoryName.LastIndexOf(IO.Path.DirectorySeparatorChar)
             If idx > -1 Then
-                fileNameWithPathOnly = fileNameWithPathOnly.Substring(0, idx + 1)
+                directoryName = directoryName.Substring(0, idx + 1)
             End If
-            Dim wmvFileNameReader As String = fileNameWithPathOnly & fileReader.ReadLine
-            PPTNameReader = fileNameWithPathOnly & fileReader.ReadLine
+            Dim wmvFileNameReader As String = directoryName & fileReader.ReadLine
+            PPTNameReader = directoryName & fileReader.ReadLine
             oPPTPres = LoadPPTFile(PPTNameReader, True, View_PPTBox)
 
             View_AxWindowsMediaPlayer.URL = wmvFileNameReader
@@ -405,7 +405,7 @@ Partial Public Class Player
     ''' </summary>
     Private Sub writeEvalGroupDetailToFile(ByVal fileName As String)
 
-        Dim countdupstr As Integer
+        Dim lineCount As Integer
         Dim curRecCurInfo As String
         Dim curRecComment1 As String = ""
         Dim curRecComment2 As String = ""
@@ -414,10 +414,10 @@ Partial Public Class Player
         Dim curRecEvalGroup As String = ""
         Dim i As Integer
         ' Holds the rewritten lines, the existing file plus the inserted record.
-        Dim temparray As New List(Of String)
+        Dim lines As New List(Of String)
         Dim fileExistOld As Boolean
         Dim curStrFromFile As String
-        Dim notDuplContent As Boolean = False
+        Dim headerFound As Boolean = False
         Dim curDateAndTime As Date = Now
 
 
@@ -563,15 +563,15 @@ Partial Public Class Player
         If fileExistOld Then
             evlfileReader = My.Computer.FileSystem.OpenTextFileReader(fileName)
             Try
-                countdupstr = 0
+                lineCount = 0
                 curStrFromFile = evlfileReader.ReadLine
                 While curStrFromFile <> "end"
-                    temparray.Add(curStrFromFile)
-                    countdupstr = countdupstr + 1
+                    lines.Add(curStrFromFile)
+                    lineCount = lineCount + 1
                     If curStrFromFile.Equals(curRecEvalGroup) Then
-                        notDuplContent = True
-                        temparray.Add(curRecCurInfo)
-                        countdupstr = countdupstr + 1
+                        headerFound = True
+                        lines.Add(curRecCurInfo)
+                        lineCount = lineCount + 1
                     End If
                     curStrFromFile = evlfileReader.ReadLine
                 End While
@@ -580,17 +580,17 @@ Partial Public Class Player
             End Try
 
 
-            ' Output goes to SaveFileDialog1.FileName, the same path that eval_mark2 passes in as
+            ' Output goes to SaveFileDialog1.FileName, the same path that View_SaveBtn_Click passes in as
             ' fileName. The whole file is rewritten from the copied lines rather than appended to.
             Dim outputfwriter As New System.IO.StreamWriter(SaveFileDialog1.FileName)
             i = 0
-            For i = 0 To countdupstr - 1
-                outputfwriter.WriteLine(temparray(i))
+            For i = 0 To lineCount - 1
+                outputfwriter.WriteLine(lines(i))
             Next
 
             ' If no matching header was found, a new header and the record are added just before
             ' the closing "end".
-            If Not notDuplContent Then
+            If Not headerFound Then
                 outputfwriter.WriteLine(curRecEvalGroup)
                 outputfwriter.WriteLine(curRecCurInfo)
             End If
@@ -615,7 +615,7 @@ Partial Public Class Player
     ''' The overwrite prompt is turned off because choosing an existing file merges the new record
     ''' into it instead of discarding its content.
     ''' </summary>
-    Private Sub eval_mark2(ByVal sender As System.Object, ByVal e As EventArgs) Handles View_SaveBtn.Click
+    Private Sub View_SaveBtn_Click(ByVal sender As System.Object, ByVal e As EventArgs) Handles View_SaveBtn.Click
 
         SaveFileDialog1.Filter = "evl File (*.evl)|*.evl"
         SaveFileDialog1.FileName = ""
