@@ -171,9 +171,9 @@ Partial Public Class Player
 
             Dim i As Integer
             Dim timeSec As Integer
-            ' Slide times sit in time_vip_arr(1) to time_vip_arr(nextTimeSlot - 1), because nextTimeSlot is the next
-            ' free slot. Each value is m_seconds at a slide change; for example, 75 is written as
-            ' "01:15" and 3675 as "61:15".
+            ' Slide times sit in time_vip_arr(1) to time_vip_arr(nextTimeSlot - 1), because
+            ' nextTimeSlot is the next free slot. Each value is m_seconds at a slide change; for
+            ' example, 75 is written as "01:15" and 3675 as "61:15".
             For i = 1 To nextTimeSlot - 1 Step 1
                 timeSec = time_vip_arr(i)
                 fso.WriteLine((timeSec \ 60).ToString("00") & ":" & (timeSec Mod 60).ToString("00"))
@@ -664,9 +664,9 @@ Partial Public Class Player
 
     Private Sub AudioDeviceCombo_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AudioDeviceCombo.SelectedIndexChanged
 
-        ' Points mMixers.Recording at the device whose name matches the chosen entry. When OS = OSTypes.WindowsXP,
-        ' it also lists that device's input lines and preselects a selectable line whose name
-        ' contains "mix", falling back to the first line.
+        ' Points mMixers.Recording at the device whose name matches the chosen entry. When OS =
+        ' OSTypes.WindowsXP, it also lists that device's input lines and preselects a selectable
+        ' line whose name contains "mix", falling back to the first line.
         If Not mMixers Is Nothing Then
             UserInputPinCombo.Items.Clear()
 

@@ -246,9 +246,9 @@ Partial Public Class Player
 
     ''' <summary>
     ''' Advances the slide show and records the elapsed second for that change. If the show is
-    ''' already past the last slide, the deck is closed and the button disabled instead.
-    ''' Example: a click at 42 s with nextTimeSlot = 1 stores time_vip_arr(1) = 42 and makes nextTimeSlot 2. Any
-    ''' exception is shown; if it is thrown before the increment, nextTimeSlot stays the same.
+    ''' already past the last slide, the deck is closed and the button disabled instead. Example: a
+    ''' click at 42 s with nextTimeSlot = 1 stores time_vip_arr(1) = 42 and makes nextTimeSlot 2.
+    ''' Any exception is shown; if it is thrown before the increment, nextTimeSlot stays the same.
     ''' </summary>
     Private Sub CreateFromVideo_NextSlideBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CreateFromVideo_NextSlideBtn.Click
         Try

@@ -589,9 +589,9 @@ Partial Public Class Player
         chk.ShowDialog()
     End Sub
     Private Sub Menu_VIPHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Menu_VIPHelp.Click
-        ' With OS = OSTypes.WindowsXP, the help file embedded in the executable is copied beside it, only if the
-        ' copy is missing, and then opened through the shell. With OS = OSTypes.Windows7 the support page is
-        ' opened in the browser. Any other OS value does nothing.
+        ' With OS = OSTypes.WindowsXP, the help file embedded in the executable is copied beside it,
+        ' only if the copy is missing, and then opened through the shell. With OS = OSTypes.Windows7
+        ' the support page is opened in the browser. Any other OS value does nothing.
         If OS = OSTypes.WindowsXP Then 'win
             'Copy docs
             Dim name As String = "vip-help.chm"

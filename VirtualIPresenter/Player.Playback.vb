@@ -77,8 +77,8 @@ Partial Public Class Player
 
     ''' <summary>
     ''' Plays only when a media URL is set, and otherwise disables the timer so ticks do not run
-    ''' against an empty player. After a stop (pauseState = 0), slidesAdvanced is reset so slide sync starts again
-    ''' from the first timestamp; after a pause, the count is kept.
+    ''' against an empty player. After a stop (pauseState = 0), slidesAdvanced is reset so slide
+    ''' sync starts again from the first timestamp; after a pause, the count is kept.
     ''' </summary>
     Private Sub ResumePlayer(ByVal player As AxWMPLib.AxWindowsMediaPlayer, ByVal timer As Timer)
         If player.URL <> "" Then
